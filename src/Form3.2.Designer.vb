@@ -1,0 +1,57 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OffGTypeRadioButtonCheck As System.Windows.Forms.RadioButton
+    Friend WithEvents OffGTypeRadioButtonLoad As System.Windows.Forms.RadioButton
+    Friend WithEvents OffGTypeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OffGTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents OffGTypeListView As System.Windows.Forms.ListView
+    Friend WithEvents FemaleGenotypes As System.Windows.Forms.TabPage
+    Friend WithEvents FemaleGtypeLabel As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents FemaleGTypeRadioButtonCheck As System.Windows.Forms.RadioButton
+    Friend WithEvents FemaleGTypeRadioButtonLoad As System.Windows.Forms.RadioButton
+    Friend WithEvents FemaleGTypeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FemaleGTypeListView As System.Windows.Forms.ListView
+    Friend WithEvents KnownPaternalSibs As System.Windows.Forms.TabPage
+    Friend WithEvents KnownPaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents NumberKnownPaternity As System.Windows.Forms.Label
+    Friend WithEvents CheckPaternity As System.Windows.Forms.RadioButton
+    Friend WithEvents LoadPaternity As System.Windows.Forms.RadioButton
+    Friend WithEvents PaternityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PaternityListView As System.Windows.Forms.ListView
+    Friend WithEvents KnownMaternalSibs As System.Windows.Forms.TabPage
+    Friend WithEvents KnownMaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents NumberKnownMaternity As System.Windows.Forms.Label
+    Friend WithEvents CheckMaternity As System.Windows.Forms.RadioButton
+    Friend WithEvents LoadMaternity As System.Windows.Forms.RadioButton
+    Friend WithEvents MaternityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MaternityListView As System.Windows.Forms.ListView
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ExcludedPaternity As System.Windows.Forms.TabPage
+    Friend WithEvents ExcPaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents NumExcPaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckExcPaternityRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LoadExcPaternityRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NumExcPaternityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ExcPaternityListView As System.Windows.Forms.ListView
+    Friend WithEvents ExcludedMaternity As System.Windows.Forms.TabPage
+    Friend WithEvents ExcMaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents NumExcMaternityLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckExcMaternityRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LoadExcMaternityRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NumExcMaternityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ExcMaternityListView As System.Windows.Forms.ListView
+    Friend WithEvents Save As System.Windows.Forms.TabPage
+    Friend WithEvents SaveRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents PaternalSibshipLabel As System.Windows.Forms.Label
+    Friend WithEvents PaternalSibshipSizeNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ProjectNote As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents MotherInCndProbLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherInCndProb As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumRunNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumRunLabel As System.Windows.Forms.Label
+End Class
