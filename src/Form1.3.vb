@@ -23,7 +23,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub AlleleFrequencyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlleleFrequencyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlleleFrequencyToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("AlleleFrequency", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -33,7 +33,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub MarkerTypeErrorRateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MarkerTypeErrorRateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkerTypeErrorRateToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("MarkerTypeErrorRate", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -43,7 +43,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub KnownPaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KnownPaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KnownPaternalSibToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("KnownPaternity", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -53,7 +53,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub KnownMaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KnownMaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KnownMaternalSibToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("KnownMaternity", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -63,7 +63,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub ExcPaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExcPaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcPaternityToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("ExcludedPaternity", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -75,7 +75,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub ExcMaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExcMaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcMaternityToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist("ExcludedMaternity", ".txt")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -86,7 +86,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub ExcPaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExcPaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcPaternalSibToolStripMenuItem.Click
         Dim FormTitle As String
         FormTitle = "Known Excluded Paternal Sibship Data"
         ListViewFileName = ProjectPath & "\ExcludedPaternalSibs.txt"
@@ -95,7 +95,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub ExcmaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExcmaternalSibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcMaternalSibToolStripMenuItem.Click
         Dim FormTitle As String
         FormTitle = "Known Excluded Maternal Sibship Data"
         ListViewFileName = ProjectPath & "\ExcludedMaternalSibs.txt"
@@ -301,7 +301,7 @@ Partial Public Class Form1
         System.IO.File.Delete(FN)
     End Sub
 
-    Private Sub ShowRunningStatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowRunningStatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowRunningStatusToolStripMenuItem.Click
         ShowForm7()
     End Sub
 
@@ -313,7 +313,7 @@ Partial Public Class Form1
         Form7.Activate()
     End Sub
 
-    Private Sub ParametersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ParametersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParametersToolStripMenuItem.Click
         ListViewFileName = ProjectPath & "\ProjectInformation.txt"
         If Not System.IO.File.Exists(ListViewFileName) Then
             MyErrorMsgBox(ListViewFileName & " does not exist!")
@@ -341,7 +341,7 @@ Partial Public Class Form1
         Form5ListviewIndex = 20
     End Sub
 
-    Private Sub ViewDataToolStripMenuItem_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ViewDataToolStripMenuItem_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewDataToolStripMenuItem.MouseEnter
         ProjectSelectedChanged()
     End Sub
 
@@ -673,7 +673,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub FullSibshipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FullSibshipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullSibshipToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist(ProjectName, ".FullSibDyad")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -683,7 +683,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub SelfingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelfingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelfingToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist(ProjectName, ".Selfer")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -693,7 +693,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub HalfSibshipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HalfSibshipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HalfSibshipToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist(ProjectName, ".HalfSibDyad")
         If ListViewFileName.Length = 0 Then Exit Sub
@@ -703,7 +703,7 @@ Partial Public Class Form1
         LoadDataToListView(ListViewFileName, FormTitle, head)
     End Sub
 
-    Private Sub PaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PaternityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaternityToolStripMenuItem.Click
         Dim FormTitle As String
         CheckFileExist(ProjectName, ".Paternity")
         If ListViewFileName.Length = 0 Then Exit Sub

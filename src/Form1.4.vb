@@ -35,4 +35,142 @@ Partial Public Class Form1
     End Sub
 #End Region
 
+#Region "Main window"
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ProjectSelectedChanged()
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub OpenProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenProjectToolStripMenuItem.Click, OpenToolStripButton.Click
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        OpenProject(FolderBrowserDialog1.SelectedPath)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the project in Folder: its counts from Colony2.dat (or Colony2_1.dat) and its data
+    ''' files. A folder without either input file is not opened.
+    ''' </summary>
+    Friend Sub OpenProject(ByVal Folder As String)
+        Dim InputFile As String = Folder & "\Colony2.dat"
+        If Not System.IO.File.Exists(InputFile) Then InputFile = Folder & "\Colony2_1.dat"
+        If Not System.IO.File.Exists(InputFile) Then
+            MyErrorMsgBox("Neither Colony2.dat nor Colony2_1.dat is in " & Folder & ": it is not a project folder!")
+            Exit Sub
+        End If
+        SetProjectFolder(Folder)
+        Dim Lines() As String = System.IO.File.ReadAllLines(InputFile)
+        NumOffspring = CInt(FirstWords(Lines(2))(0))
+        NumLoci = CInt(FirstWords(Lines(3))(0))
+        NumSex = CInt(FirstWords(Lines(6))(0))
+        AllowInbreeding = CInt(FirstWords(Lines(7))(0))
+        Monogamy(0) = CInt(FirstWords(Lines(9))(0))
+        Monogamy(1) = CInt(FirstWords(Lines(9))(1))
+        NumCandidate(0) = CountRows("MaleGenotype.txt")
+        NumCandidate(1) = CountRows("FemaleGenotype.txt")
+        NumKnownSibship(0) = CountRows("KnownPaternity.txt")
+        NumKnownSibship(1) = CountRows("KnownMaternity.txt")
+        NumExcParentage(0) = CountRows("ExcludedPaternity.txt")
+        NumExcParentage(1) = CountRows("ExcludedMaternity.txt")
+        NumExcSibship(0) = CountRows("ExcludedPaternalSibs.txt")
+        NumExcSibship(1) = CountRows("ExcludedMaternalSibs.txt")
+        ProjectSelected = True
+        ProjectSelectedChanged()
+    End Sub
+
+    ''' <summary>ProjectPath is the folder and ProjectName its name.</summary>
+    Private Sub SetProjectFolder(ByVal Folder As String)
+        ProjectPath = Folder.TrimEnd("\"c, "/"c)
+        ProjectName = ProjectPath.Substring(ProjectPath.LastIndexOfAny({"\"c, "/"c}) + 1)
+    End Sub
+
+    Private Function FirstWords(ByVal Line As String) As String()
+        Return Line.Split({" "c, vbTab(0), ","c}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>The rows of a project data file after its header line, 0 where it is absent.</summary>
+    Private Function CountRows(ByVal FileName As String) As Integer
+        If Not System.IO.File.Exists(ProjectPath & "\" & FileName) Then Return 0
+        Dim Rows As Integer = -1
+        For Each Line As String In System.IO.File.ReadAllLines(ProjectPath & "\" & FileName)
+            If Line.Trim.Length > 0 Then Rows += 1
+        Next
+        Return Math.Max(Rows, 0)
+    End Function
+
+    Private Sub CloseProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseProjectToolStripMenuItem.Click
+        For Each Child As Form In Me.MdiChildren
+            Child.Close()
+        Next
+        ProjectSelected = False
+        ProjectSelectedChanged()
+    End Sub
+
+    Private Sub NewProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewProjectToolStripMenuItem.Click, NewToolStripButton.Click
+        Dim Kind As MsgBoxResult = MsgBox("Is the new dataset empirical?" & vbCrLf & "Yes: an empirical dataset." & vbCrLf & "No: a simulated dataset.", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "New Project")
+        If Kind = MsgBoxResult.Cancel Then Exit Sub
+        Dim Description As String = FolderBrowserDialog1.Description
+        FolderBrowserDialog1.Description = "Select or make the folder of the new project"
+        Dim Answer As DialogResult = FolderBrowserDialog1.ShowDialog()
+        FolderBrowserDialog1.Description = Description
+        If Answer <> DialogResult.OK Then Exit Sub
+        SetProjectFolder(FolderBrowserDialog1.SelectedPath)
+        Dim NewForm As Form = If(Kind = MsgBoxResult.Yes, CType(Form3, Form), FormSimu)
+        NewForm.MdiParent = Me
+        NewForm.Show()
+    End Sub
+
+    Private Sub ShowGenotypeData(ByVal FileName As String, ByVal FormTitle As String, ByVal Index As Integer)
+        CheckFileExist(FileName, ".txt")
+        If ListViewFileName.Length = 0 Then Exit Sub
+        Form5ListviewIndex = Index
+        Dim head() As String = {"String"}
+        LoadDataToListView(ListViewFileName, FormTitle, head)
+    End Sub
+
+    Private Sub OffspringGenotypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffspringGenotypeToolStripMenuItem.Click
+        ShowGenotypeData("OffspringGenotype", "Offspring Genotype Data", 11)
+    End Sub
+
+    Private Sub MaleGenotypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaleGenotypeToolStripMenuItem.Click
+        ShowGenotypeData("MaleGenotype", "Male Genotype Data", 12)
+    End Sub
+
+    Private Sub FemaleGenotypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FemaleGenotypeToolStripMenuItem.Click
+        ShowGenotypeData("FemaleGenotype", "Female Genotype Data", 12)
+    End Sub
+
+    Private Sub TrueDadGtypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueDadGtypeToolStripMenuItem.Click
+        LoadTrueGenotype("Dad", 1)
+    End Sub
+
+    Private Sub TrueMumGtypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueMumGtypeToolStripMenuItem.Click
+        LoadTrueGenotype("Mum", 2)
+    End Sub
+
+    Private Sub TrueMaleGtypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueMaleGtypeToolStripMenuItem.Click
+        LoadTrueGenotype("Male", 3)
+    End Sub
+
+    Private Sub TrueFemaleGtypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueFemaleGtypeToolStripMenuItem.Click
+        LoadTrueGenotype("Female", 4)
+    End Sub
+
+    Private Sub TrueOffGtypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrueOffGtypeToolStripMenuItem.Click
+        LoadTrueGenotype("Offspring", 5)
+    End Sub
+
+    Private Sub SubStructureMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubStructureMenuItem.Click
+        ProbSubStructure.MdiParent = Me
+        ProbSubStructure.Show()
+    End Sub
+
+    Private Sub ShowRunningStatusPlotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowRunningStatusPlotToolStripMenuItem.Click
+        FrmRealtime.MdiParent = Me
+        FrmRealtime.Show()
+    End Sub
+#End Region
+
 End Class
