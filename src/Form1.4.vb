@@ -41,6 +41,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If MyProcessRunning Then
+            If MsgBox("Colony is running! Stop the run and quit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Enquiry") = MsgBoxResult.No Then
+                e.Cancel = True
+                Exit Sub
+            End If
+            myProcess.Kill()
+        End If
         NotifyIcon1.Visible = False
     End Sub
 
@@ -170,6 +177,65 @@ Partial Public Class Form1
     Private Sub ShowRunningStatusPlotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowRunningStatusPlotToolStripMenuItem.Click
         FrmRealtime.MdiParent = Me
         FrmRealtime.Show()
+    End Sub
+#End Region
+
+#Region "Run"
+    Private Sub StartRunningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartRunningToolStripMenuItem.Click
+        If Not System.IO.File.Exists(ProjectPath & "\Colony2.dat") Then
+            MyErrorMsgBox(ProjectPath & "\Colony2.dat does not exist!")
+            Exit Sub
+        End If
+        CheckOutputFilePath()
+        ' A new process for each run; the Handles clauses follow it.
+        myProcess = New Process
+        With myProcess.StartInfo
+            .FileName = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), "Colony2.exe")
+            .WorkingDirectory = ProjectPath
+            .UseShellExecute = False
+            .CreateNoWindow = True
+            .RedirectStandardOutput = True
+        End With
+        myProcess.EnableRaisingEvents = True
+        myProcess.SynchronizingObject = Me
+        Form7.TextBox1.Clear()
+        myProcess.Start()
+        myProcess.BeginOutputReadLine()
+        MyProcessRunning = True
+        ProcessStartingTime = myProcess.StartTime.ToString
+        ProjectSelectedChanged()
+    End Sub
+
+    ''' <summary>
+    ''' Each line of the engine goes to the running-status window. A progress line of 23 numbers
+    ''' (the iterate, then the current and best value of each series) fills MidResult and redraws
+    ''' the chart of the series chosen.
+    ''' </summary>
+    Private Sub myProcess_OutputDataReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs) Handles myProcess.OutputDataReceived
+        If e.Data Is Nothing Then Exit Sub
+        Form7.TextBox1.AppendText(e.Data & vbCrLf)
+        Dim Values() As String = e.Data.Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Numbers(22) As Single
+        If Values.Length <> 23 Then Exit Sub
+        For i As Integer = 0 To 22
+            If Not Single.TryParse(Values(i), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Numbers(i)) Then Exit Sub
+        Next
+        MidResult(1, 0) = Numbers(0)
+        For k As Integer = 0 To 10
+            MidResult(k, 1) = Numbers(2 * k + 1)
+            MidResult(k, 2) = Numbers(2 * k + 2)
+        Next
+        Dim Plot As FrmRealtime = TryCast(Application.OpenForms("FrmRealtime"), FrmRealtime)
+        If Plot IsNot Nothing AndAlso Plot.ComboBox1.SelectedIndex > 0 Then Plot.UpdateData(DatasetIndex(Plot.ComboBox1.SelectedIndex))
+    End Sub
+
+    Private Sub myProcess_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles myProcess.Exited
+        MyProcessRunning = False
+        ProjectSelectedChanged()
+    End Sub
+
+    Private Sub StopRunningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopRunningToolStripMenuItem.Click
+        If MyProcessRunning Then myProcess.Kill()
     End Sub
 #End Region
 
