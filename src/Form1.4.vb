@@ -239,4 +239,111 @@ Partial Public Class Form1
     End Sub
 #End Region
 
+#Region "Print"
+    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
+        PageSetupDialog1.PageSettings = PrintPageSettings
+        PageSetupDialog1.ShowDialog()
+    End Sub
+
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+        If Not PrepareToPrint() Then Exit Sub
+        PrintPreviewDialog1.Document = PrintDocument1
+        ' The preview puts a controller of its own on the document; Print needs the one it had.
+        Dim Controller As Printing.PrintController = PrintDocument1.PrintController
+        PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = Controller
+    End Sub
+
+    Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem1.Click, PrintToolStripButton.Click
+        If Not PrepareToPrint() Then Exit Sub
+        PrintDialog1.Document = PrintDocument1
+        If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages Then
+            FirstPage = PrintDocument1.PrinterSettings.FromPage
+            LastPage = PrintDocument1.PrinterSettings.ToPage
+        End If
+        PrintDocument1.Print()
+    End Sub
+
+    ''' <summary>
+    ''' StringToPrint gets the table in the active window, Form5's grid or the list on the wizard's
+    ''' page, a line per row, each cell padded to its column's width. False when there is none.
+    ''' </summary>
+    Private Function PrepareToPrint() As Boolean
+        MyListView = Nothing
+        MyDataGridView = Nothing
+        Dim NumCol As Integer = 0
+        If TypeOf ActiveMdiChild Is Form5 Then
+            MyDataGridView = CType(ActiveMdiChild, Form5).DataGridView1
+            NumCol = MyDataGridView.ColumnCount
+        ElseIf TypeOf ActiveMdiChild Is Form3 Then
+            For Each Item As Control In CType(ActiveMdiChild, Form3).TabControl1.SelectedTab.Controls
+                If TypeOf Item Is ListView Then MyListView = CType(Item, ListView)
+            Next
+            If MyListView IsNot Nothing Then NumCol = MyListView.Columns.Count
+        End If
+        If NumCol = 0 Then
+            MyErrorMsgBox("There is no table to print in the active window!")
+            Return False
+        End If
+        ReDim ColumnWidth(NumCol - 1)
+        DetermineColumnWidth(ColumnWidth, NumCol)
+        Dim Builder As New System.Text.StringBuilder
+        Dim Cells(NumCol - 1) As String, i As Integer, j As Integer
+        For j = 0 To NumCol - 1
+            Cells(j) = If(MyListView Is Nothing, MyDataGridView.Columns(j).Name, MyListView.Columns(j).Text)
+        Next
+        AppendPrintLine(Builder, Cells)
+        For i = 0 To If(MyListView Is Nothing, MyDataGridView.RowCount, MyListView.Items.Count) - 1
+            For j = 0 To NumCol - 1
+                If MyListView IsNot Nothing Then
+                    Cells(j) = If(j < MyListView.Items(i).SubItems.Count, MyListView.Items(i).SubItems(j).Text, "")
+                Else
+                    Cells(j) = MyDataGridView.Rows(i).Cells(j).Value.ToString
+                End If
+            Next
+            AppendPrintLine(Builder, Cells)
+        Next
+        StringToPrint = Builder.ToString
+        PrintDocument1.DefaultPageSettings = PrintPageSettings
+        FirstPage = 0
+        LastPage = 0
+        Return True
+    End Function
+
+    ''' <summary>The first column is left-aligned, the others right-aligned to their widths.</summary>
+    Private Sub AppendPrintLine(ByVal Builder As System.Text.StringBuilder, ByVal Cells() As String)
+        For j As Integer = 0 To Cells.Length - 1
+            Builder.Append(If(j = 0, Cells(j).PadRight(ColumnWidth(j)), Cells(j).PadLeft(ColumnWidth(j))))
+        Next
+        Builder.Append(vbLf)
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        CurrentLineNumber = 0
+        currPage = 0
+    End Sub
+
+    ''' <summary>
+    ''' Prints as many lines as fit within the margins. Pages outside FirstPage .. LastPage, when a
+    ''' range was chosen, are passed over.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Lines() As String = StringToPrint.TrimEnd(vbLf(0)).Split(vbLf(0))
+        Dim LineHeight As Single = PrintFont.GetHeight(e.Graphics)
+        Dim LinesPerPage As Integer = Math.Max(1, CInt(Math.Floor(e.MarginBounds.Height / LineHeight)))
+        Dim Printed As Boolean = False
+        Do Until Printed OrElse CurrentLineNumber >= Lines.Length
+            currPage += 1
+            Printed = FirstPage = 0 OrElse currPage >= FirstPage
+            For k As Integer = 0 To LinesPerPage - 1
+                If CurrentLineNumber >= Lines.Length Then Exit For
+                If Printed Then e.Graphics.DrawString(Lines(CurrentLineNumber), PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + k * LineHeight)
+                CurrentLineNumber += 1
+            Next
+        Loop
+        e.HasMorePages = CurrentLineNumber < Lines.Length AndAlso (FirstPage = 0 OrElse currPage < LastPage)
+    End Sub
+#End Region
+
 End Class
