@@ -381,6 +381,7 @@ Module MyModule
                         For scount = 0 To subitem
                             MyListView.Columns.Add(SList(scount), ListViewColumnWidth)
                         Next
+                        AddColumnQ = False
                     Else
                         intRows += 1
                         ' subitem is zero-based, so a row with fields 0 to 4 counts as 5 columns.

@@ -31,9 +31,14 @@ Module UI
         SyncLock Answers
             If Host Is Nothing Then Start()
         End SyncLock
+        Reset()
+        Host.Invoke(action)
+    End Sub
+
+    ''' <summary>Forgets the dialogs seen and the answers not used.</summary>
+    Public Sub Reset()
         Seen.Clear()
         Answers.Clear()
-        Host.Invoke(action)
     End Sub
 
     ''' <summary>Queues the answer for the next dialog.</summary>
@@ -54,6 +59,14 @@ Module UI
                End Sub)
     End Sub
 
+    ''' <summary>Answers a file dialog with the file given, as a user types it and clicks Open.</summary>
+    Public Sub Open(file As String)
+        Answer(Sub(f)
+                   AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub)
+    End Sub
+
     Public Function AllControls(c As Control) As Collections.Generic.IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
@@ -63,10 +76,14 @@ Module UI
         If dialog Is Nothing Then Exit Sub
         Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Seen.Add(dialog.Text & ": " & If(text Is Nothing, "", text.GetValue(dialog)))
-        If Answers.Count > 0 Then
-            Answers.Dequeue()(dialog)
-        Else
-            dialog.DialogResult = DialogResult.Cancel
-        End If
+        Try
+            If Answers.Count > 0 Then
+                Answers.Dequeue()(dialog)
+                Exit Sub
+            End If
+        Catch ex As Exception
+            Seen.Add("answer failed: " & ex.Message)
+        End Try
+        dialog.DialogResult = DialogResult.Cancel
     End Sub
 End Module
