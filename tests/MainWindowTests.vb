@@ -34,8 +34,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AFolderWithoutInputIsNotOpened()
         UI.Run(Sub()
-                   Main.Show()
-                   If MyModule.ProjectSelected Then Main.CloseProjectToolStripMenuItem.PerformClick()
+                   Project.CloseAll()
                    Dim path = Project.Copy()
                    IO.File.Delete(IO.Path.Combine(path, "Colony2.dat"))
                    Main.FolderBrowserDialog1.SelectedPath = path
@@ -64,8 +63,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewProjectOpensTheWizardOrTheSimulationFormInTheFolderChosen()
         UI.Run(Sub()
-                   Main.Show()
-                   If MyModule.ProjectSelected Then Main.CloseProjectToolStripMenuItem.PerformClick()
+                   Project.CloseAll()
                    Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N"), "NewProj")
                    IO.Directory.CreateDirectory(path)
                    Main.FolderBrowserDialog1.SelectedPath = path

@@ -15,11 +15,21 @@ Module Project
         Return path
     End Function
 
+    ''' <summary>Closes any open project and the windows left from other tests.</summary>
+    Public Sub CloseAll()
+        Main.Show()
+        If MyModule.ProjectSelected Then Main.CloseProjectToolStripMenuItem.PerformClick()
+        For Each child In Main.MdiChildren
+            UI.Answer(DialogResult.Yes)
+            child.Close()
+            UI.Reset()
+        Next
+    End Sub
+
     ''' <summary>Closes any open project, then opens a copy of the test project and gives its folder.</summary>
     Public Function Open() As String
         Dim path = Copy()
-        Main.Show()
-        If MyModule.ProjectSelected Then Main.CloseProjectToolStripMenuItem.PerformClick()
+        CloseAll()
         Main.FolderBrowserDialog1.SelectedPath = path
         UI.Answer(DialogResult.OK)
         Main.OpenProjectToolStripMenuItem.PerformClick()

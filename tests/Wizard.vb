@@ -9,13 +9,7 @@ Module Wizard
     End Property
 
     Public Function Open() As String
-        Main.Show()
-        If MyModule.ProjectSelected Then Main.CloseProjectToolStripMenuItem.PerformClick()
-        If Application.OpenForms.OfType(Of Form3)().Any() Then
-            UI.Answer(DialogResult.Yes)
-            Form.Close()
-            UI.Reset()
-        End If
+        Project.CloseAll()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N"), "NewProj")
         IO.Directory.CreateDirectory(path)
         Main.FolderBrowserDialog1.SelectedPath = path
