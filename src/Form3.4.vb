@@ -302,8 +302,6 @@ Partial Public Class Form3
         ' A minimum of 0 is allowed, because a project may have no female candidates.
         CheckNumIndivInput(ErrorFlag, FemaleGTypeTextBox, "female candidates", 0)
 
-        If Monoecious.Checked Then PageChecked(3) = False
-
         Dim CandidateNumber As Integer = 0
 
         If ErrorFlag = 0 Then
@@ -343,8 +341,242 @@ Partial Public Class Form3
         LoadGenotypeToListView(ErrorFlag, FemaleGTypeListView, FemaleGTypeTextBox, FemaleGtypeLabel, FemaleGTypeRadioButtonLoad, FemaleGTypeRadioButtonCheck, 0, "Female")
         If ErrorFlag <> 0 Then Exit Sub
         FemaleGtypeFileName = ProjectPath & "\FemaleGenotype.txt"
-        If Monoecious.Checked Then PageChecked(3) = False
         SetPageNotChecked(4, 8, 2)
+    End Sub
+#End Region
+
+#Region "  Pages: Known and Excluded Parentage  "
+    ''' <summary>
+    ''' A page's number of offspring, a whole number from 0: Load and Check on when above 0; 0 makes
+    ''' the page done, any other change not done.
+    ''' </summary>
+    Private Sub ParentageNumberChanged(ByVal Page As Integer, ByVal NumberBox As TextBox, ByVal LoadButton As RadioButton, ByVal CheckButton As RadioButton, ByVal Item As String)
+        Dim ErrorFlag As Integer
+        CheckNumIndivInput(ErrorFlag, NumberBox, Item, 0)
+        Dim Number As Integer = If(ErrorFlag = 0, CInt(NumberBox.Text), 0)
+        LoadButton.Enabled = (ErrorFlag = 0 AndAlso Number > 0)
+        CheckButton.Enabled = LoadButton.Enabled
+        PageChecked(Page) = (ErrorFlag = 0 AndAlso Number = 0)
+    End Sub
+
+    ''' <summary>Loads the file the user picks into List, and copies it into the project as FileName.</summary>
+    Private Sub LoadParentage(ByVal Page As Integer, ByVal List As ListView, ByVal FileName As String)
+        PageChecked(Page) = False
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ListViewFileName = ProjectPath & "\" & FileName
+        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(OpenFileDialog1.FileName))
+        ClearListView(List)
+        Dim intColumns, intRows As Integer
+        SetStatusStrip("Loading " & FileName, 100)
+        LoadListViewFile(List, intColumns, intRows, False, 0)
+    End Sub
+
+    ''' <summary>
+    ''' A page is done when it has as many rows as its number, each offspring ID among the loaded
+    ''' offspring and each parent ID after it among the loaded Parents, and its threshold, where it
+    ''' has one, is a probability. Otherwise a message names the first row at fault.
+    ''' </summary>
+    Private Sub CheckParentage(ByVal Page As Integer, ByVal NumberBox As TextBox, ByVal List As ListView, ByVal Parents As ListView, ByVal Parent As String, ByVal Threshold As TextBox)
+        PageChecked(Page) = False
+        Dim ErrorMessage As String = "", Prob As Double, i, j As Integer
+        If List.Items.Count <> Val(NumberBox.Text) Then ErrorMessage = "The number in the text box, " & NumberBox.Text & ", is not equal to the number (" & List.Items.Count.ToString & ") of rows loaded!"
+        If Threshold IsNot Nothing AndAlso Not (Double.TryParse(Threshold.Text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Prob) AndAlso Prob >= 0 AndAlso Prob <= 1) Then ErrorMessage = "The exclusion threshold must be a probability from 0 to 1!"
+        For i = 0 To List.Items.Count - 1
+            If ErrorMessage <> "" Then Exit For
+            Dim Row As ListViewItem = List.Items(i)
+            If Row.SubItems.Count < 2 Then ErrorMessage = "Row " & (i + 1).ToString & ", " & Row.Text & ", names no " & Parent & "!"
+            If OffGTypeListView.FindItemWithText(Row.Text, False, 0, False) Is Nothing Then ErrorMessage = "Row " & (i + 1).ToString & ": offspring " & Row.Text & " is not among the offspring!"
+            For j = 1 To Row.SubItems.Count - 1
+                If ErrorMessage = "" AndAlso Parents.FindItemWithText(Row.SubItems(j).Text, False, 0, False) Is Nothing Then ErrorMessage = "Row " & (i + 1).ToString & ": " & Parent & " " & Row.SubItems(j).Text & " of offspring " & Row.Text & " is not among the candidate " & Parent & "s!"
+            Next
+        Next
+        If ErrorMessage <> "" Then
+            MyErrorMsgBox(ErrorMessage)
+        Else
+            PageChecked(Page) = True
+        End If
+    End Sub
+
+    Private Sub PaternityTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaternityTextBox.TextChanged
+        ParentageNumberChanged(5, PaternityTextBox, LoadPaternity, CheckPaternity, "offspring with known paternity")
+    End Sub
+
+    Private Sub LoadPaternity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPaternity.Click
+        LoadParentage(5, PaternityListView, "KnownPaternity.txt")
+    End Sub
+
+    Private Sub CheckPaternity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckPaternity.Click
+        CheckParentage(5, PaternityTextBox, PaternityListView, MaleGTypeListView, "male", PaternityExcThreshold)
+    End Sub
+
+    Private Sub MaternityTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaternityTextBox.TextChanged
+        ParentageNumberChanged(6, MaternityTextBox, LoadMaternity, CheckMaternity, "offspring with known maternity")
+    End Sub
+
+    Private Sub LoadMaternity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadMaternity.Click
+        LoadParentage(6, MaternityListView, "KnownMaternity.txt")
+    End Sub
+
+    Private Sub CheckMaternity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMaternity.Click
+        CheckParentage(6, MaternityTextBox, MaternityListView, FemaleGTypeListView, "female", MaternityExcThreshold)
+    End Sub
+
+    Private Sub NumExcPaternityTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumExcPaternityTextBox.TextChanged
+        ParentageNumberChanged(7, NumExcPaternityTextBox, LoadExcPaternityRadioButton, CheckExcPaternityRadioButton, "offspring with excluded paternity")
+    End Sub
+
+    Private Sub LoadExcPaternityRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadExcPaternityRadioButton.Click
+        LoadParentage(7, ExcPaternityListView, "ExcludedPaternity.txt")
+    End Sub
+
+    Private Sub CheckExcPaternityRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckExcPaternityRadioButton.Click
+        CheckParentage(7, NumExcPaternityTextBox, ExcPaternityListView, MaleGTypeListView, "male", Nothing)
+    End Sub
+
+    Private Sub NumExcMaternityTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumExcMaternityTextBox.TextChanged
+        ParentageNumberChanged(8, NumExcMaternityTextBox, LoadExcMaternityRadioButton, CheckExcMaternityRadioButton, "offspring with excluded maternity")
+    End Sub
+
+    Private Sub LoadExcMaternityRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadExcMaternityRadioButton.Click
+        LoadParentage(8, ExcMaternityListView, "ExcludedMaternity.txt")
+    End Sub
+
+    Private Sub CheckExcMaternityRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckExcMaternityRadioButton.Click
+        CheckParentage(8, NumExcMaternityTextBox, ExcMaternityListView, FemaleGTypeListView, "female", Nothing)
+    End Sub
+#End Region
+
+#Region "  Page: Save  "
+    ''' <summary>
+    ''' With the markers, genotype pages and each known or excluded page that has a number done,
+    ''' writes ProjectInformation.txt and the engine's input Colony2.dat, then opens the project.
+    ''' </summary>
+    Private Sub SaveRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveRadioButton.Click
+        Dim Numbers() As TextBox = {PaternityTextBox, MaternityTextBox, NumExcPaternityTextBox, NumExcMaternityTextBox}
+        For Page As Integer = 1 To 8
+            If Not PageChecked(Page) AndAlso (Page <= 4 OrElse Val(Numbers(Page - 5).Text) > 0) Then
+                MyErrorMsgBox("The page " & TabControl1.TabPages(Page).Text & " is not done yet!")
+                TabControl1.SelectedIndex = Page
+                Exit Sub
+            End If
+        Next
+        Dim Species As Integer = If(Monoecious.Checked, 1, 2)
+        Dim Prior As Integer = Math.Max(0, ListBoxPrior.SelectedIndex)
+        Dim RunLength As Integer = If(ShortRun.Checked, 1, If(LongRun.Checked, 3, If(VeryLongRun.Checked, 4, 2)))
+        Dim Method As Integer = If(RadioButton2.Checked, 0, If(RadioButton13.Checked, 2, 1))
+        Dim Precision As Integer = If(RadioButton11.Checked, 0, If(RadioButton6.Checked, 2, If(RadioButton12.Checked, 3, 1)))
+        Dim Info As New System.Text.StringBuilder
+        Dim Choice = Sub(Name As String, Value As String) Info.AppendLine(Name & ": " & Value)
+        Choice("Project", ProjectPath & "\" & ProjectName)
+        Choice("Species", If(Species = 1, "Monoecious", "Dioecious"))
+        Choice("Ploidy", If(HaploDiploid.Checked, "HaploDiploid", "Diploid"))
+        Choice("Male mating", If(MaleMonogamy.Checked, "Monogamy", "Polygamy"))
+        Choice("Female mating", If(FemaleMonogamy.Checked, "Monogamy", "Polygamy"))
+        Choice("Inbreeding", If(RadioButtonInbreeding.Checked, "Yes", "No"))
+        Choice("Clone", If(RadioButtonClone.Checked, "Yes", "No"))
+        Choice("Update allele frequency", If(ComboBoxUpdateAlleleFre.SelectedIndex = 1, "Yes", "No"))
+        Choice("Sibship size scaling", If(ComboBoxSibshipScale.SelectedIndex = 1, "Yes", "No"))
+        Choice("Sibship prior", ListBoxPrior.Items(Prior).ToString)
+        Choice("Paternal sibship size", PaternalSibshipSizeNumericUpDown.Value.ToString)
+        Choice("Maternal sibship size", MaternalSibshipSizeNumericUpDown.Value.ToString)
+        Choice("Allele frequency", If(AlleleFrequencyKnown.Checked, "Known", "Unknown"))
+        Choice("Number of runs", NumRunNumericUpDown.Value.ToString)
+        Choice("Length of run", {"Short", "Medium", "Long", "Very Long"}(RunLength - 1))
+        Choice("Analysis method", {"PLS", "FL", "FPLS"}(Method))
+        Choice("Likelihood precision", {"Low", "Medium", "High", "Very high"}(Precision))
+        Choice("Random number seed", RandomNumberSeed.Value.ToString)
+        Info.AppendLine("Note:")
+        Info.AppendLine(ProjectNote.Text)
+        System.IO.File.WriteAllText(ProjectPath & "\ProjectInformation.txt", Info.ToString)
+
+        Dim Dat As New System.Text.StringBuilder
+        Dim Setting = Sub(Value As String, Comment As String) Dat.AppendLine(Value.PadRight(28) & " ! " & Comment)
+        Dim Path As String = "'" & ProjectPath & "\" & ProjectName & "'"
+        Setting(Path, "Dataset name")
+        Setting(Path, "Output file name")
+        Setting(OffGTypeTextBox.Text, "Number of offspring in the sample")
+        Setting(NumberOfMarker.Text, "Number of loci")
+        Setting(RandomNumberSeed.Value.ToString, "Seed for random number generator")
+        Setting(If(ComboBoxUpdateAlleleFre.SelectedIndex = 1, "1", "0"), "0/1=Not updating/updating allele frequency")
+        Setting(Species.ToString, "2/1=Dioecious/Monoecious species")
+        Setting(If(RadioButtonInbreeding.Checked, "1", "0"), "0/1=No inbreeding/inbreeding")
+        Setting(If(HaploDiploid.Checked, "1", "0"), "0/1=Diploid species/HaploDiploid species")
+        Setting(If(MaleMonogamy.Checked, "1", "0") & "  " & If(FemaleMonogamy.Checked, "1", "0"), "0/1=Polygamy/Monogamy for males & females")
+        Setting(If(RadioButtonClone.Checked, "1", "0"), "0/1=Clone inference =No/Yes")
+        Setting(If(ComboBoxSibshipScale.SelectedIndex = 1, "1", "0"), "0/1=Scale full sibship=No/Yes")
+        Setting(Prior.ToString, "0/1/2/3/4=No/Weak/Medium/Strong/Optimal sibship prior")
+        If Prior > 0 Then Setting(PaternalSibshipSizeNumericUpDown.Value.ToString & "  " & MaternalSibshipSizeNumericUpDown.Value.ToString, "Average paternal & maternal sibship sizes")
+        Setting(If(AlleleFrequencyKnown.Checked, "1", "0"), "0/1=Unknown/Known population allele frequency")
+        If AlleleFrequencyKnown.Checked Then
+            Dim Frequencies() As String = DataRows("AlleleFrequency.txt")
+            Dim Counts As String = ""
+            For j As Integer = 0 To Frequencies.Length \ 2 - 1
+                Counts &= Frequencies(2 * j).Split(" "c).Length.ToString & " "
+            Next
+            Setting(Counts.TrimEnd, "Number of alleles per locus")
+            AppendRows(Dat, Frequencies)
+        End If
+        Setting(NumRunNumericUpDown.Value.ToString, "Number of runs")
+        Setting(RunLength.ToString, "Length of run")
+        Setting("0", "0/1=Monitor method by Iterate#/Time in second")
+        Setting("1", "Monitor interval in Iterate# / in seconds")
+        Setting("1", "Windows version")
+        Setting(Method.ToString, "0/1/2=PLS/FL/FPLS")
+        Setting(Precision.ToString, "0/1/2/3=Low/Medium/High/Very high precision")
+        AppendRows(Dat, DataRows("MarkerTypeErrorRate.txt", 0))
+        AppendRows(Dat, DataRows("OffspringGenotype.txt"))
+        Setting(Val(FatherInCndProb.Text).ToString(Globalization.CultureInfo.InvariantCulture) & "  " & Val(MotherInCndProb.Text).ToString(Globalization.CultureInfo.InvariantCulture), "Prob. of dad/mum included in the candidates")
+        Dim Males() As String = If(MaleGTypeListView.Items.Count > 0, DataRows("MaleGenotype.txt"), New String() {})
+        Dim Females() As String = If(FemaleGTypeListView.Items.Count > 0, DataRows("FemaleGenotype.txt"), New String() {})
+        Setting(Males.Length.ToString & "  " & Females.Length.ToString, "Numbers of candidate males & females")
+        AppendRows(Dat, Males)
+        AppendRows(Dat, Females)
+        Setting(PaternityListView.Items.Count.ToString & "  " & If(PaternityListView.Items.Count > 0, PaternityExcThreshold.Text, "0"), "Number of offspring with known father & exclusion threshold")
+        AppendRows(Dat, ListRows(PaternityListView, False))
+        Setting(MaternityListView.Items.Count.ToString & "  " & If(MaternityListView.Items.Count > 0, MaternityExcThreshold.Text, "0"), "Number of offspring with known mother & exclusion threshold")
+        AppendRows(Dat, ListRows(MaternityListView, False))
+        Setting("0", "Number of known paternal sibships")
+        Setting("0", "Number of known maternal sibships")
+        Dim Excluded() As ListView = {ExcPaternityListView, ExcMaternityListView, ExcPaternalSibshipListView, ExcMaternalSibshipListView}
+        Dim ExcludedName() As String = {"fathers", "mothers", "paternal sibs", "maternal sibs"}
+        For k As Integer = 0 To 3
+            Setting(Excluded(k).Items.Count.ToString, "Number of offspring with excluded " & ExcludedName(k))
+            AppendRows(Dat, ListRows(Excluded(k), True))
+        Next
+        System.IO.File.WriteAllText(ProjectPath & "\Colony2.dat", Dat.ToString)
+        DataSaved = True
+        Form1.OpenProject(ProjectPath)
+        Me.Close()
+    End Sub
+
+    ''' <summary>The non-empty lines of a project file after its first Skip lines, separators made spaces.</summary>
+    Private Function DataRows(ByVal FileName As String, Optional ByVal Skip As Integer = 1) As String()
+        Dim Rows As New Collections.Generic.List(Of String)
+        For Each Line As String In System.IO.File.ReadAllLines(ProjectPath & "\" & FileName)
+            Line = String.Join(" ", Line.Split({" "c, ","c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries))
+            If Line.Length > 0 Then Rows.Add(Line)
+        Next
+        Return Rows.GetRange(Math.Min(Skip, Rows.Count), Rows.Count - Math.Min(Skip, Rows.Count)).ToArray
+    End Function
+
+    ''' <summary>The rows of a list; with Counted, the number of IDs after the first is put before them.</summary>
+    Private Function ListRows(ByVal List As ListView, ByVal Counted As Boolean) As String()
+        Dim Rows(List.Items.Count - 1) As String
+        For i As Integer = 0 To List.Items.Count - 1
+            Dim IDs As New Collections.Generic.List(Of String)
+            For Each Cell As ListViewItem.ListViewSubItem In List.Items(i).SubItems
+                IDs.Add(Cell.Text)
+            Next
+            If Counted Then IDs.Insert(1, (IDs.Count - 1).ToString)
+            Rows(i) = String.Join(" ", IDs)
+        Next
+        Return Rows
+    End Function
+
+    Private Sub AppendRows(ByVal Dat As System.Text.StringBuilder, ByVal Rows() As String)
+        For Each Row As String In Rows
+            Dat.AppendLine(Row)
+        Next
     End Sub
 #End Region
 
