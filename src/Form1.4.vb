@@ -68,6 +68,11 @@ Partial Public Class Form1
             Exit Sub
         End If
         SetProjectFolder(Folder)
+        ' A simulated project holds only replicates, Colony2_1.dat, Colony2_2.dat ...
+        NumRepeat = 0
+        Do While InputFile.EndsWith("_1.dat") AndAlso System.IO.File.Exists(Folder & "\Colony2_" & (NumRepeat + 1).ToString & ".dat")
+            NumRepeat += 1
+        Loop
         Dim Lines() As String = System.IO.File.ReadAllLines(InputFile)
         NumOffspring = CInt(FirstWords(Lines(2))(0))
         NumLoci = CInt(FirstWords(Lines(3))(0))

@@ -22,10 +22,14 @@ Module Wizard
 
     ''' <summary>Writes a file of the lines given outside the project and picks it in the next file dialog.</summary>
     Public Sub Pick(ParamArray lines() As String)
+        UI.Open(Write(lines))
+    End Sub
+
+    Public Function Write(ParamArray lines() As String) As String
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N") & ".txt")
         IO.File.WriteAllLines(file, lines)
-        UI.Open(file)
-    End Sub
+        Return file
+    End Function
 
     Public Function PageDone(page As Integer) As Boolean
         Return CType(GetType(Form3).GetField("PageChecked", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form), Boolean())(page)
