@@ -46,6 +46,9 @@ Partial Public Class Form1
                 e.Cancel = True
                 Exit Sub
             End If
+            ' The window is going: its engine's events must no longer reach it.
+            myProcess.EnableRaisingEvents = False
+            myProcess.CancelOutputRead()
             myProcess.Kill()
         End If
         NotifyIcon1.Visible = False

@@ -63,22 +63,15 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewProjectOpensTheWizardOrTheSimulationFormInTheFolderChosen()
         UI.Run(Sub()
-                   Project.CloseAll()
-                   Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N"), "NewProj")
-                   IO.Directory.CreateDirectory(path)
-                   Main.FolderBrowserDialog1.SelectedPath = path
-                   UI.Answer(DialogResult.Yes)
-                   UI.Answer(DialogResult.OK)
-                   Main.NewProjectToolStripMenuItem.PerformClick()
-                   Assert.Same(Main, Colony.My.MyProject.Forms.Form3.MdiParent)
+                   Dim path = Wizard.Open()
+                   Assert.Same(Main, Wizard.Form.MdiParent)
                    Assert.Equal(path, MyModule.ProjectPath)
                    Assert.Equal("NewProj", MyModule.ProjectName)
-                   Colony.My.MyProject.Forms.Form3.Close()
+                   Wizard.Form.Close()
                    UI.Answer(DialogResult.No)
                    UI.Answer(DialogResult.OK)
                    Main.NewToolStripButton.PerformClick()
                    Assert.Same(Main, Colony.My.MyProject.Forms.FormSimu.MdiParent)
-                   Colony.My.MyProject.Forms.FormSimu.Close()
                End Sub)
     End Sub
 End Class
