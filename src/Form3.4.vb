@@ -47,6 +47,15 @@ Partial Public Class Form3
         If Index < 0 Then Index = -1
     End Sub
 
+    ''' <summary>
+    ''' Copies the file picked in OpenFileDialog1 into the project as FileName, which ListViewFileName
+    ''' then names. The bytes are read first, so picking the project's own file leaves it as it is.
+    ''' </summary>
+    Private Sub CopyIntoProject(ByVal FileName As String)
+        ListViewFileName = ProjectPath & "\" & FileName
+        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(OpenFileDialog1.FileName))
+    End Sub
+
     Private Sub ClearListView(ByVal List As ListView)
         List.Items.Clear()
         List.Columns.Clear()
@@ -62,8 +71,7 @@ Partial Public Class Form3
         If ErrorFlag <> 0 Then Exit Sub
         ErrorFlag = 1
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ListViewFileName = ProjectPath & "\" & Kind & "Genotype.txt"
-        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(OpenFileDialog1.FileName))
+        CopyIntoProject(Kind & "Genotype.txt")
         ClearListView(List)
         Dim intColumns, intRows As Integer
         SetStatusStrip("Loading " & Kind.ToLower & " genotypes", CInt(NumberBox.Text))
@@ -227,8 +235,7 @@ Partial Public Class Form3
             Exit Sub
         End If
         SameMarkerType = If(Array.TrueForAll(MarkerDom, Function(t) t = 0), CByte(0), If(Array.TrueForAll(MarkerDom, Function(t) t = 1), CByte(1), CByte(2)))
-        ListViewFileName = ProjectPath & "\MarkerTypeErrorRate.txt"
-        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(MarkerFileName))
+        CopyIntoProject("MarkerTypeErrorRate.txt")
         Dim intColumns, intRows As Integer
         LoadListViewFile(MarkerTypeListView, intColumns, intRows, False, 0)
         PageChecked(1) = True
@@ -244,8 +251,7 @@ Partial Public Class Form3
             Exit Sub
         End If
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ListViewFileName = ProjectPath & "\AlleleFrequency.txt"
-        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(OpenFileDialog1.FileName))
+        CopyIntoProject("AlleleFrequency.txt")
         ClearListView(AlleleFrequencyListView)
         Dim intColumns, intRows As Integer
         SetStatusStrip("Loading allele frequency data", 2 * CInt(Val(NumberOfMarker.Text)))
@@ -363,8 +369,7 @@ Partial Public Class Form3
     Private Sub LoadParentage(ByVal Page As Integer, ByVal List As ListView, ByVal FileName As String)
         PageChecked(Page) = False
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ListViewFileName = ProjectPath & "\" & FileName
-        System.IO.File.WriteAllBytes(ListViewFileName, System.IO.File.ReadAllBytes(OpenFileDialog1.FileName))
+        CopyIntoProject(FileName)
         ClearListView(List)
         Dim intColumns, intRows As Integer
         SetStatusStrip("Loading " & FileName, 100)
