@@ -49,9 +49,13 @@ Partial Public Class Form1
             ' The window is going: its engine's events must no longer reach it.
             myProcess.EnableRaisingEvents = False
             myProcess.CancelOutputRead()
-            myProcess.Kill()
+            If Not myProcess.HasExited Then myProcess.Kill()
         End If
         NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     Private Sub OpenProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenProjectToolStripMenuItem.Click, OpenToolStripButton.Click
@@ -207,6 +211,8 @@ Partial Public Class Form1
         myProcess.EnableRaisingEvents = True
         myProcess.SynchronizingObject = Me
         Form7.TextBox1.Clear()
+        ' The chart starts afresh with the new run.
+        FrmRealtime.FrmRealTimeNumPoint = 0
         myProcess.Start()
         myProcess.BeginOutputReadLine()
         MyProcessRunning = True
@@ -243,7 +249,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub StopRunningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopRunningToolStripMenuItem.Click
-        If MyProcessRunning Then myProcess.Kill()
+        If MyProcessRunning AndAlso Not myProcess.HasExited Then myProcess.Kill()
     End Sub
 #End Region
 

@@ -40,6 +40,10 @@ Public Class RunTests
                    Next
                    Assert.Equal(5, plot.FrmRealTimeNumPoint)
                    Assert.NotNull(plot.winChartViewer1.Image)
+                   ' A second run, the plot still open, charts that run alone.
+                   Main.StartRunningToolStripMenuItem.PerformClick()
+                   WaitFor(Function() Status.Text.Contains("Colony2 finished"))
+                   Assert.Equal(5, plot.FrmRealTimeNumPoint)
                End Sub)
     End Sub
 
@@ -57,6 +61,25 @@ Public Class RunTests
                    WaitFor(Function() Not Main.MyProcessRunning)
                    Assert.DoesNotContain("Colony2 finished", Status.Text)
                    Assert.True(Main.StartRunningToolStripMenuItem.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksDuringARunAndQuitsWhenTheRunEndedBeforeTheAnswer()
+        UI.Run(Sub()
+                   Project.Open()
+                   Dim window = Main
+                   window.StartRunningToolStripMenuItem.PerformClick()
+                   Dim engine = CType(GetType(Form1).GetProperty("myProcess", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window), Diagnostics.Process)
+                   UI.Answer(Sub(f)
+                                 Do Until engine.HasExited
+                                     Threading.Thread.Sleep(20)
+                                 Loop
+                                 f.DialogResult = DialogResult.Yes
+                             End Sub)
+                   window.ExitToolStripMenuItem.PerformClick()
+                   Assert.Contains("Stop the run and quit?", UI.Seen.Last())
+                   Assert.True(window.IsDisposed)
                End Sub)
     End Sub
 

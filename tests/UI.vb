@@ -3,7 +3,8 @@ Imports System.Threading
 ''' <summary>
 ''' Runs test code on one window thread, as the program runs, and answers the modal dialogs that
 ''' the code under test opens: each dialog is handed to the next queued answer, or closed with
-''' Cancel when none is queued, and its caption and text are kept in Seen.
+''' Cancel when none is queued, and its caption and text are kept in Seen, as are the exceptions
+''' that reach the window thread's message loop.
 ''' </summary>
 Module UI
     Private Host As Control
@@ -15,6 +16,7 @@ Module UI
         Dim t As New Thread(Sub()
                                 Host = New Control()
                                 Host.CreateControl()
+                                AddHandler Application.ThreadException, Sub(s, e) Seen.Add("exception: " & e.Exception.Message)
                                 Dim tick As New Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler tick.Tick, AddressOf AnswerDialog
                                 tick.Start()
