@@ -137,9 +137,9 @@ Public Class ProbSubStructure
                     ' appended if that name exists, e.g. "Proj.ProbSubStructure0".
                     If testOW Is "" Then
                         testOW = DefaultName
-                        If IO.File.Exists(testOW) Then
+                        If IO.File.Exists(ProjectPath & "\" & testOW) Then
                             For counter2 As Integer = 0 To 9999999
-                                If Not IO.File.Exists(testOW & counter2.ToString) Then
+                                If Not IO.File.Exists(ProjectPath & "\" & testOW & counter2.ToString) Then
                                     testOW &= counter2.ToString
                                     Exit For
                                 End If
@@ -148,7 +148,7 @@ Public Class ProbSubStructure
                         Exit For
                     Else
                         ' Answering No asks for the name again.
-                        If MsgBox("File " & testOW & " already exists! Replace it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Enquiry") = vbYes Then
+                        If Not IO.File.Exists(ProjectPath & "\" & testOW) OrElse MsgBox("File " & testOW & " already exists! Replace it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Enquiry") = vbYes Then
                             Exit For
                         End If
                     End If

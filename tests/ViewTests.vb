@@ -67,9 +67,17 @@ Public Class ViewTests
                    Assert.Contains("Prob of SubStructure (2) = " & (Math.Exp(-1) / total).ToString, report)
                    Assert.Contains("Prob of SubStructure (3) = " & (Math.Exp(-2) / total).ToString, report)
                    Assert.Contains("O2".PadRight(30) & "M1".PadRight(30) & "F2", report)
-                   UI.Answer(DialogResult.No)
+                   ' Cancel at the name box saves beside a report already in the folder.
+                   Dim saved = IO.Path.Combine(MyModule.ProjectPath, "Proj.ProbSubStructure")
+                   IO.File.WriteAllText(saved, "old report")
+                   UI.Reset()
+                   UI.Answer(DialogResult.Yes)
+                   UI.Answer(DialogResult.Cancel)
                    window.Close()
-                   Assert.Contains("Save changes?", UI.Seen.Last())
+                   Assert.Contains("Save changes?", UI.Seen(0))
+                   Assert.Equal(2, UI.Seen.Count)
+                   Assert.Equal("old report", IO.File.ReadAllText(saved))
+                   Assert.Equal(report, IO.File.ReadAllText(saved & "0"))
                End Sub)
     End Sub
 End Class
