@@ -1733,6 +1733,7 @@ Partial Class Form3
         'Diploid
         '
         Me.Diploid.AutoSize = True
+        Me.Diploid.Checked = True
         Me.Diploid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Diploid.Location = New System.Drawing.Point(27, 11)
         Me.Diploid.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)

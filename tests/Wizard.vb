@@ -37,7 +37,6 @@ Module Wizard
 
     ''' <summary>Loads a marker file of two codominant loci, or of the types given.</summary>
     Public Sub LoadMarkers(Optional types As String = "0 0")
-        Form.Diploid.Checked = True
         Form.TabControl1.SelectedTab = Form.Markers
         Form.NumberOfMarker.Text = "2"
         Pick("MK1 MK2", types, "0.01 0.01", "0.02 0.02")

@@ -55,6 +55,7 @@ Public Class WizardSaveTests
                    Assert.Equal({1, 0}, MyModule.NumKnownSibship)
                    Assert.Equal({0, 1}, MyModule.NumExcParentage)
                    Dim dat = IO.File.ReadAllLines(IO.Path.Combine(path, "Colony2.dat"))
+                   Assert.StartsWith("0 ", dat(8))
                    Assert.Contains(dat, Function(l) l = "O4 2 F2 F1")
                    Assert.Contains("Species: Monoecious", IO.File.ReadAllText(IO.Path.Combine(path, "ProjectInformation.txt")))
                    Assert.True(Main.OffspringGenotypeToolStripMenuItem.Enabled)
