@@ -23,7 +23,8 @@ Partial Public Class FormSimu
                     ' The message appears only when the current tab is not the first, but the
                     ' selection is always sent back to TabPage1.
                     If TabControl1.SelectedIndex > 0 Then MsgBox(errinfo, MsgBoxStyle.Information, "Information")
-                    TabControl1.SelectedTab = TabPage1
+                    ' Under Mono the selection has moved when the event comes: cancel it, not nest another.
+                    If e Is Nothing Then TabControl1.SelectedTab = TabPage1 Else e.Cancel = e.TabPage IsNot TabPage1
                     Exit Sub
                 End If
             End If

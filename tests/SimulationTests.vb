@@ -56,10 +56,14 @@ Public Class SimulationTests
                    Simu.NumericUpDown4.Value = 2
                    Simu.NumericUpDown3.Value = 1
                    Simu.TabControl1.SelectedIndex = 1
+                   Assert.Contains("sibship sizes must be the same", Assert.Single(UI.Seen))
                    Assert.Same(Simu.TabPage1, Simu.TabControl1.SelectedTab)
+                   Assert.True(Simu.TabPage1.Visible)
+                   Assert.False(Simu.TabPage2.Visible)
                    Simu.NumericUpDown3.Value = 2
                    Simu.TabControl1.SelectedIndex = 1
                    Assert.Same(Simu.TabPage2, Simu.TabControl1.SelectedTab)
+                   Assert.True(Simu.TabPage2.Visible)
                End Sub)
     End Sub
 
