@@ -27,6 +27,12 @@ Module UI
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        ' The window thread closes its windows and ends before the runtime shuts down: under Mono the
+        ' shutdown otherwise finalizes them while the thread is being aborted.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            Host.Invoke(New Action(AddressOf Application.ExitThread))
+                                                            t.Join()
+                                                        End Sub
     End Sub
 
     Public Sub Run(action As Action)
