@@ -7,15 +7,7 @@ Public Class SimulationTests
 
     ''' <summary>Opens the simulation form through File > New Project (simulated) on a new folder.</summary>
     Private Shared Function Open() As String
-        Project.CloseAll()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N"), "SimProj")
-        IO.Directory.CreateDirectory(path)
-        Main.FolderBrowserDialog1.SelectedPath = path
-        UI.Answer(DialogResult.No)
-        UI.Answer(DialogResult.OK)
-        Main.NewProjectToolStripMenuItem.PerformClick()
-        UI.Reset()
-        Return path
+        Return Project.NewProject("SimProj", DialogResult.No)
     End Function
 
     Private Shared Sub ChooseAll()

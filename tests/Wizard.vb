@@ -9,15 +9,7 @@ Module Wizard
     End Property
 
     Public Function Open() As String
-        Project.CloseAll()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "colony-" & Guid.NewGuid().ToString("N"), "NewProj")
-        IO.Directory.CreateDirectory(path)
-        Main.FolderBrowserDialog1.SelectedPath = path
-        UI.Answer(DialogResult.Yes)
-        UI.Answer(DialogResult.OK)
-        Main.NewProjectToolStripMenuItem.PerformClick()
-        UI.Seen.Clear()
-        Return path
+        Return Project.NewProject("NewProj", DialogResult.Yes)
     End Function
 
     ''' <summary>Writes a file of the lines given outside the project and picks it in the next file dialog.</summary>
