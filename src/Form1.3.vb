@@ -140,13 +140,14 @@ Partial Public Class Form1
             End With
             SetStatusStrip("Setting columns for " & HeadString, 20)
         End If
+        Dim sr As StreamReader = Nothing
         Try
             Cursor.Current = Cursors.WaitCursor
             Application.DoEvents()
             Dim FileLine As String
             Dim LineFeed As Integer
             Dim fs As New FileStream(ListViewFileName, FileMode.Open, FileAccess.Read)
-            Dim sr As New StreamReader(fs)
+            sr = New StreamReader(fs)
             FileLine = ""
             ' Builds the header from up to 10000 lines. Blank lines are skipped, a line ending in
             ' "&" continues on the next one, and the first line without "&" ends the header.
@@ -154,7 +155,7 @@ Partial Public Class Form1
                 Dim temp As String = sr.ReadLine()
                 If Trim(temp) = "" Then 'skip empty lines
                 ElseIf temp.Substring(temp.Length - 1, 1) = "&" Then
-                    FileLine = FileLine & " " & temp.Substring(0, temp.Length - 2) ' combine the lines if it is transfered to next line with &
+                    FileLine = FileLine & " " & temp.Substring(0, temp.Length - 1) ' combine the lines if it is transfered to next line with &
                 Else
                     If FileLine = "" Then
                         FileLine = Trim(temp)
@@ -208,6 +209,7 @@ Partial Public Class Form1
             ResultsInListView(HeadString, MyVariables, MyType, NumRows)
         Catch ex As Exception
             ErrorMsg = "Error in loading file " & ListViewFileName
+            If sr IsNot Nothing Then sr.Close()
         End Try
         nullStatusStrip(ErrorMsg)
     End Sub
@@ -252,10 +254,10 @@ Partial Public Class Form1
         Dim sr As New StreamReader(fs)
         Dim FileLine As String = ""
         ' Takes the first non-empty line of Colony2.dat, the one compared with the project path
-        ' below.
+        ' below. A file without one ends in the read error.
         Do While FileLine.Length = 0
             Try
-                FileLine = Trim(sr.ReadLine)
+                FileLine = sr.ReadLine.Trim
             Catch ex As Exception
                 MyErrorMsgBox("Error in reading Colony2.dat file!")
                 sr.Close()
@@ -456,10 +458,11 @@ Partial Public Class Form1
         ' Progress runs to NRow + 1: one step for the header and one per row. SetPrgValue caps the
         ' value, so extra rows do not overflow the bar.
         If NRow > 0 Then SetStatusStrip("Loading " & FormTitle, NRow + 1)
+        Dim sr As StreamReader = Nothing
         Try
             ' Reads the form-level ListViewFileName, not an argument, so callers set it before
             ' calling.
-            Dim sr As New StreamReader(ListViewFileName)
+            sr = New StreamReader(ListViewFileName)
             Form5.workTable.BeginLoadData()
             Dim ncol As Integer = ColumnName.Length - 1
             Dim MyLine(ncol) As String
@@ -513,6 +516,10 @@ Partial Public Class Form1
                     If index > 0 Then MyLine_i = MyLine_i.Substring(index)
                 Else
                     MyLine_i = Trim(sr.ReadLine())
+                    ' Blank lines are skipped, and runs of blanks are one separator, as in the full
+                    ' parse above.
+                    If MyLine_i.Length = 0 Then Continue Do
+                    Do While MyLine_i.Contains("  ") : MyLine_i = MyLine_i.Replace("  ", " ") : Loop
                     If MyLine_i.Contains(" ") Then MyLine_i = MyLine_i.Replace(" ", ",")
                     ' A trailing comma gives the last field a terminating comma, so IndexOf finds
                     ' an end for every field.
@@ -595,6 +602,7 @@ Partial Public Class Form1
             sr.Close()
 
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             MsgBox(ex.Message)
             If NRow > 0 Then nullStatusStrip("")
             Exit Sub

@@ -207,7 +207,7 @@ Partial Public Class Form3
 
             If Not CheckAll Then
                 Dim GenotypeBuilder As New System.Text.StringBuilder
-                Dim LastColumn As Integer = Math.Min(2 * Max, intColumns)
+                Dim LastColumn As Integer = Math.Min(2 * Max, intColumns - 1)
                 Dim c As Integer
                 For c = 1 To LastColumn
                     GenotypeBuilder.Append(Tmp(c) & " ")
@@ -241,7 +241,7 @@ Partial Public Class Form3
                     If IndivType = itemList(p) AndAlso ThisAllele = "-99" Then
                         Genotypes(p, j) = -99
                         MissingIndv = 1
-                    ElseIf ThisAllele = LastAllele Then
+                    ElseIf ThisAllele = LastAllele AndAlso Not (TmpSameMarkerType(j) <> 0 AndAlso LastInteger > 2) Then
                         Genotypes(p, j) = LastInteger
                     Else
                         ConvertTextToInteger(ThisAllele, intIndiv, 0)
@@ -552,7 +552,7 @@ Partial Public Class Form3
                         strg = sr.ReadLine
                     Catch ex As Exception
                         MyErrorMessage = ex.Message
-                        GoTo ExitBecauseOfOneError
+                        GoTo CloseFiles
                     End Try
 
                     Dim CndID As String = OffGTypeListView.Items(Index).SubItems(0).Text
@@ -599,8 +599,8 @@ Partial Public Class Form3
         nullStatusStrip("")
         Exit Sub
 
-' Jumps come here only while the genotype reader is open. Execution then falls through to report
-' the message.
+' Jumps come here only while a reader is open, the genotype reader or the offspring reader of the
+' candidate comparison. Execution then falls through to report the message.
 CloseFiles:
         sr.Close()
         fs.Close()

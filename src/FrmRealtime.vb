@@ -180,16 +180,18 @@ Public Class FrmRealtime
 
         ' Rescales only when the newest values reach the remembered bounds. The range is padded by
         ' the spread on each side. For example, A = -120 and B = -100 give -140 to -80. Equal
-        ' values give zero spread.
+        ' values are padded by a tenth of their size, or by 1 at 0, so the range is never empty.
         If (minValue >= (minDataAB) Or maxValue <= maxDataAB) Then
-            minValue = minDataAB - (maxDataAB - minDataAB)
-            maxValue = maxDataAB + (maxDataAB - minDataAB)
-            c.yAxis().setLinearScale(minValue, maxValue)
+            Dim spread As Double = maxDataAB - minDataAB
+            If spread = 0 Then spread = If(maxDataAB = 0, 1, Math.Abs(maxDataAB) / 10)
+            minValue = minDataAB - spread
+            maxValue = maxDataAB + spread
         End If
+        c.yAxis().setLinearScale(minValue, maxValue)
 
         ' Add a line layer for the lines, using a line width of 2 pixels
 
-        c.xAxis().setDateScale(Iterate(0), Iterate(sampleSize1))
+        c.xAxis().setLinearScale(Iterate(0), Iterate(sampleSize1))
         c.xAxis().setLabelFormat("{value}")
 
         ' A negative minimum, such as a log likelihood, switches the y labels to scientific

@@ -424,6 +424,7 @@ Module MyModule
 
                 If intRows = 0 Then
                     ErrorMessage = "Empty file!"
+                    MyListView.EndUpdate()
                     GoTo ShowStatus
                 End If
 
@@ -433,6 +434,8 @@ Module MyModule
                 ' Any failure reports zero rows, so callers treat the load as failed.
                 intRows = 0
                 ErrorMessage = ex.Message
+                sr.Close()
+                MyListView.EndUpdate()
                 GoTo ShowStatus
             End Try
             Cursor.Current = Cursors.Default
@@ -441,6 +444,7 @@ Module MyModule
             ErrorMessage = ex.Message
         End Try
 ShowStatus:
+        Cursor.Current = Cursors.Default
         ' Errors are reported only for the list views tracked above. For the others, the only sign
         ' of an error is intRows = 0.
         If CheckBoolean Then Form3.nullStatusStrip(ErrorMessage)

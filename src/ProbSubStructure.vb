@@ -27,10 +27,11 @@ Public Class ProbSubStructure
             fileName &= ".ConfigArchive"
         End If
 
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             Cursor.Current = Cursors.WaitCursor
             Dim fs As New System.IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim sr As New System.IO.StreamReader(fs)
+            sr = New System.IO.StreamReader(fs)
 
             NumConfig = -1
             Dim n1 As Integer, counter As Integer, maxcount As Integer, lineData As String
@@ -93,15 +94,17 @@ Public Class ProbSubStructure
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             MsgBox("Error in loading file " & ProjectName & ".ConfigArchive! Please try again.", MsgBoxStyle.Information, "Information")
             Me.Close()
         End Try
     End Sub
 
     Private Sub LoadDataToListBox(ByVal ListViewFileName As String, ByVal MyListBox As ListBox)
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             Dim fs As New System.IO.FileStream(ListViewFileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim sr As New System.IO.StreamReader(fs)
+            sr = New System.IO.StreamReader(fs)
             Dim lineData As String = sr.ReadLine
             ' The first line is a header. The ID is the first token of the first 60 characters,
             ' with commas treated as spaces.
@@ -117,6 +120,7 @@ Public Class ProbSubStructure
             End While
             sr.Close()
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             MsgBox("Error in loading data into ListBox!", MsgBoxStyle.Information, "Information")
         End Try
     End Sub

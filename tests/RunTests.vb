@@ -103,6 +103,11 @@ Public Class RunTests
                    WaitFor(Function() Not Main.MyProcessRunning)
                    Assert.Equal(written, IO.File.GetLastWriteTimeUtc(input))
                    Assert.Equal(after, IO.File.ReadAllLines(input))
+                   ' A file of blank lines is a read error.
+                   IO.File.WriteAllLines(input, {"", " "})
+                   Main.StartRunningToolStripMenuItem.PerformClick()
+                   Assert.Contains("Error in reading Colony2.dat file!", UI.Seen.Last())
+                   WaitFor(Function() Not Main.MyProcessRunning)
                End Sub)
     End Sub
 End Class

@@ -60,6 +60,24 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub OverTenThousandOffspringAtOver200DominantLociCheckOnTheLeadingLoci()
+        UI.Run(Sub()
+                   Wizard.Open()
+                   Dim loci = Enumerable.Range(0, 201)
+                   Wizard.Form.TabControl1.SelectedTab = Wizard.Form.Markers
+                   Wizard.Form.NumberOfMarker.Text = "201"
+                   Wizard.Pick(String.Join(" ", loci.Select(Function(l) "MK" & l)), String.Join(" ", loci.Select(Function(l) "1")), String.Join(" ", loci.Select(Function(l) "0.01")), String.Join(" ", loci.Select(Function(l) "0.02")))
+                   Wizard.Form.LoadMarkerTypes.PerformClick()
+                   Wizard.Form.TabControl1.SelectedTab = Wizard.Form.OffspringGenotypes
+                   Wizard.Form.OffGTypeTextBox.Text = "10001"
+                   Wizard.Pick({"ID"}.Concat(Enumerable.Range(0, 10001).Select(Function(i) "O" & i & " " & String.Join(" ", loci.Select(Function(l) 1 + ((i >> (l Mod 14)) And 1))))).ToArray())
+                   Wizard.Form.OffGTypeRadioButtonLoad.PerformClick()
+                   Wizard.Form.OffGTypeRadioButtonCheck.PerformClick()
+                   Assert.True(Wizard.PageDone(2))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AMarkerFileWithAWrongTypeOrCountIsRefused()
         UI.Run(Sub()
                    Wizard.Open()

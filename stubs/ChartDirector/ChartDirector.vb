@@ -66,10 +66,6 @@ Namespace ChartDirector
             Min = lowerLimit : Max = upperLimit : Scaled = True
         End Sub
 
-        Public Sub setDateScale(ByVal lowerLimit As Double, ByVal upperLimit As Double)
-            setLinearScale(lowerLimit, upperLimit)
-        End Sub
-
         Public Sub setLabelFormat(ByVal formatString As String)
             LabelFormat = formatString
         End Sub
