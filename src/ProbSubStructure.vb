@@ -273,18 +273,18 @@ Public Class ProbSubStructure
                         Return
                     End If
                 End If
-                ' For offspring counter, a parent ID must match exactly unless it starts with * or
-                ' # in both configs. Only such labels may differ between configs.
-                For counter3 = 0 To 1
-                    Dim c0 As String = Trim(Config(counter3, offidx(counter), j0)).Substring(0, 1)
-                    Dim c1 As String = Trim(Config(counter3, offidx(counter), j1)).Substring(0, 1)
-                    If (c0 <> "*" AndAlso c0 <> "#") Or (c1 <> "*" AndAlso c1 <> "#") Then
-                        If Trim(Config(counter3, offidx(counter), j0)) <> Trim(Config(counter3, offidx(counter), j1)) Then
-                            test = False
-                            Return
-                        End If
+            Next
+            ' For offspring counter, a parent ID must match exactly unless it starts with * or
+            ' # in both configs. Only such labels may differ between configs.
+            For counter3 = 0 To 1
+                Dim c0 As String = Trim(Config(counter3, offidx(counter), j0)).Substring(0, 1)
+                Dim c1 As String = Trim(Config(counter3, offidx(counter), j1)).Substring(0, 1)
+                If (c0 <> "*" AndAlso c0 <> "#") Or (c1 <> "*" AndAlso c1 <> "#") Then
+                    If Trim(Config(counter3, offidx(counter), j0)) <> Trim(Config(counter3, offidx(counter), j1)) Then
+                        test = False
+                        Return
                     End If
-                Next
+                End If
             Next
         Next
     End Sub
