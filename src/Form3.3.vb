@@ -573,6 +573,8 @@ Partial Public Class Form3
                             ' row is kept.
                             For i As Integer = 1 To Max * 2
                                 tmpi = strg.IndexOf(SpacingChar, tmpi) + 1
+                                ' A shorter row is compared to its end.
+                                If tmpi = 0 Then tmpi = strg.Length + 1 : Exit For
                             Next
                             tmpi = tmpi - 2
                             If tempGenoStr = strg.Substring(FindCndIndex, tmpi - FindCndIndex + 1) Then

@@ -60,20 +60,27 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub OverTenThousandOffspringAtOver200DominantLociCheckOnTheLeadingLoci()
+    Public Sub OverTenThousandMalesAtOver200DominantLociCheckOnTheLeadingLoci()
         UI.Run(Sub()
                    Wizard.Open()
                    Dim loci = Enumerable.Range(0, 201)
+                   Dim Row = Function(i As Integer) "O" & i & " " & String.Join(" ", loci.Select(Function(l) 1 + ((i >> (l Mod 14)) And 1)))
                    Wizard.Form.TabControl1.SelectedTab = Wizard.Form.Markers
                    Wizard.Form.NumberOfMarker.Text = "201"
                    Wizard.Pick(String.Join(" ", loci.Select(Function(l) "MK" & l)), String.Join(" ", loci.Select(Function(l) "1")), String.Join(" ", loci.Select(Function(l) "0.01")), String.Join(" ", loci.Select(Function(l) "0.02")))
                    Wizard.Form.LoadMarkerTypes.PerformClick()
                    Wizard.Form.TabControl1.SelectedTab = Wizard.Form.OffspringGenotypes
-                   Wizard.Form.OffGTypeTextBox.Text = "10001"
-                   Wizard.Pick({"ID"}.Concat(Enumerable.Range(0, 10001).Select(Function(i) "O" & i & " " & String.Join(" ", loci.Select(Function(l) 1 + ((i >> (l Mod 14)) And 1))))).ToArray())
+                   Wizard.Form.OffGTypeTextBox.Text = "2"
+                   Wizard.Pick("ID", Row(0), Row(1))
                    Wizard.Form.OffGTypeRadioButtonLoad.PerformClick()
                    Wizard.Form.OffGTypeRadioButtonCheck.PerformClick()
-                   Assert.True(Wizard.PageDone(2))
+                   ' The males include the two offspring, with their genotypes.
+                   Wizard.Form.TabControl1.SelectedTab = Wizard.Form.MaleGenotypes
+                   Wizard.Form.MaleGTypeTextBox.Text = "10001"
+                   Wizard.Pick({"ID"}.Concat(Enumerable.Range(0, 10001).Select(Row)).ToArray())
+                   Wizard.Form.MaleGTypeRadioButtonLoad.PerformClick()
+                   Wizard.Form.MaleGTypeRadioButtonCheck.PerformClick()
+                   Assert.True(Wizard.PageDone(3))
                End Sub)
     End Sub
 
