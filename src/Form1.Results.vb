@@ -174,9 +174,7 @@ Partial Public Class Form1
             If FileLine.Contains(" ") Then FileLine = Replace(Trim(FileLine), " ", ",")
             Dim Variables() As String = Split(Trim(FileLine), ",")
             If NumRows > 0 Then SetPrgValue(20)
-            Dim vkl As Integer = Variables.Length - 1
-            Dim MyVariables(vkl), MyType(vkl) As String
-            Dim headkl As Integer = head.Length
+            Dim MyVariables(Variables.Length - 1), MyType(Variables.Length - 1) As String
             Dim j As Integer = -1
             If NumRows > 0 Then
                 SetPrgValue(0)
@@ -190,7 +188,7 @@ Partial Public Class Form1
                     If NumRows > 0 Then SetPrgValue(i)
                     j = j + 1
                     MyVariables(j) = Variables(i)
-                    If j < headkl Then
+                    If j < head.Length Then
                         MyType(j) = head(j)
                     Else
                         MyType(j) = "String"
@@ -425,7 +423,7 @@ Partial Public Class Form1
             End If
             ' Tables over 200 columns size only the displayed cells; narrower ones get the fixed
             ' widths set below.
-            If ColumnName.Length > 200 Then
+            If ColumnName.Length > MaxColumn Then
                 .DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCellsExceptHeader
             Else
                 .DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
@@ -648,33 +646,27 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub DetermineColumnWidth(ByRef ColumnWidth() As Integer, ByVal NumCol As Integer)
         Dim i As Integer, j As Integer, len As Integer
-        Dim MyActiverListView As ListView
         ' The grid is measured only when MyListView is Nothing.
         If MyListView Is Nothing Then
-            Dim MyActiveGridView As DataGridView
-            MyActiveGridView = MyDataGridView
             For i = 0 To NumCol - 1
-                ColumnWidth(i) = MyActiveGridView.Columns(i).Name.Length
+                ColumnWidth(i) = MyDataGridView.Columns(i).Name.Length
             Next
-            For i = 0 To MyActiveGridView.RowCount - 1
+            For i = 0 To MyDataGridView.RowCount - 1
                 For j = 0 To NumCol - 1
-                    len = MyActiveGridView.Rows(i).Cells(j).Value.ToString.Length
+                    len = MyDataGridView.Rows(i).Cells(j).Value.ToString.Length
                     If len > ColumnWidth(j) Then ColumnWidth(j) = len
                 Next
             Next
-            MyActiveGridView = Nothing
         Else
-            MyActiverListView = MyListView
             For i = 0 To NumCol - 1
-                ColumnWidth(i) = MyActiverListView.Columns(i).Text.Length
+                ColumnWidth(i) = MyListView.Columns(i).Text.Length
             Next
-            For i = 0 To MyActiverListView.Items.Count - 1
-                For j = 0 To MyActiverListView.Items(i).SubItems.Count - 1
-                    len = MyActiverListView.Items(i).SubItems(j).Text.Length
+            For i = 0 To MyListView.Items.Count - 1
+                For j = 0 To MyListView.Items(i).SubItems.Count - 1
+                    len = MyListView.Items(i).SubItems(j).Text.Length
                     If len > ColumnWidth(j) Then ColumnWidth(j) = len
                 Next
             Next
-            MyActiverListView = Nothing
         End If
         For i = 1 To NumCol - 1
             ColumnWidth(i) += 2

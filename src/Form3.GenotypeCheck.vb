@@ -44,7 +44,7 @@ Partial Public Class Form3
 
         NumberOfLoci = CInt(NumberOfMarker.Text)
 
-        Dim AllelesPerLocus(NumberOfLoci - 1) As Byte, TmpIntG As Integer
+        Dim AllelesPerLocus(NumberOfLoci - 1) As Byte, AlleleColumns As Integer
 
         Dim k As Integer
 
@@ -55,9 +55,9 @@ Partial Public Class Form3
             For k = 0 To NumberOfLoci - 1
                 AllelesPerLocus(k) = 1
             Next
-            TmpIntG = NumberOfLoci
+            AlleleColumns = NumberOfLoci
         Else
-            TmpIntG = 0  'number of columns for 1st diploid chromosome
+            AlleleColumns = 0  'number of columns for 1st diploid chromosome
             ' SameMarkerType 0 or 1 applies to every locus and gives 2 - type columns per locus. A
             ' value of 2 means mixed types, so each locus takes its own MarkerDom flag. For
             ' example, MarkerDom {0,1,0} gives 2+1+2 = 5 allele columns.
@@ -65,11 +65,11 @@ Partial Public Class Form3
                 For k = 0 To NumberOfLoci - 1
                     AllelesPerLocus(k) = 2 - SameMarkerType
                 Next
-                TmpIntG = NumberOfLoci * AllelesPerLocus(0)
+                AlleleColumns = NumberOfLoci * AllelesPerLocus(0)
             Else
                 For k = 0 To NumberOfLoci - 1
                     AllelesPerLocus(k) = 2 - MarkerDom(k)
-                    TmpIntG = TmpIntG + AllelesPerLocus(k)
+                    AlleleColumns = AlleleColumns + AllelesPerLocus(k)
                 Next
             End If
         End If
@@ -82,7 +82,7 @@ Partial Public Class Form3
         ' Expected columns per row are the ID column, then the allele columns, then one ploidy
         ' column for offspring when DomHapDip is 1. With the 5 columns above, an offspring row has
         ' 7.
-        intColumns = TmpIntG + 1 + DomHap_Dip
+        intColumns = AlleleColumns + 1 + DomHap_Dip
 
         Dim IDString(intRows - 1) As String 'To temprarily store individual ID. 
         Dim IDIndex(intRows - 1) As Integer 'to locate the original index of an elemnet of IDString() in Array.Sort if IDString() is sorted later.
@@ -312,7 +312,7 @@ Partial Public Class Form3
             ' loci with two observed alleles in (2). If (1) and (2) are both present, the row
             ' mixes haploid-style and diploid-style loci.
             If MissingIndv = 1 Then
-                Dim PhenotypeIndex As Object = New Integer(2) {}
+                Dim PhenotypeIndex(2) As Integer
                 For j = 0 To NumberOfLoci - 1
                     If Genotypes(0, j) < 1 Then
                         PhenotypeIndex(0) = PhenotypeIndex(0) + 1
@@ -339,7 +339,7 @@ Partial Public Class Form3
                 Dim missing As Integer = 0
                 Index2 = 0
                 j = -1
-                While Index2 < TmpIntG
+                While Index2 < AlleleColumns
 
                     Index2 = Index2 + 1
                     j = j + 1
@@ -436,28 +436,28 @@ Partial Public Class Form3
 
             Dim NumberOfDuplicate As Integer = 0
 
-            Dim LociIndex(LastIndex) As Integer, strg2(LastIndex) As String
+            Dim RowIndex(LastIndex) As Integer, SortedGenotype(LastIndex) As String
             For j = 0 To LastIndex
-                strg2(j) = UniqueGenotype(j)
-                LociIndex(j) = j
+                SortedGenotype(j) = UniqueGenotype(j)
+                RowIndex(j) = j
             Next
 
             ' After sorting, identical keys are next to each other. The inner loop stops at the
             ' first different key, and UniqueFlag stops a row from being reported twice.
-            Array.Sort(strg2, LociIndex)
+            Array.Sort(SortedGenotype, RowIndex)
 
             For Index = 0 To LastIndex
-                toolstripprogressbar4.Value = Index
+                ToolStripProgressBar4.Value = Index
                 Windows.Forms.Application.DoEvents()
                 If UniqueFlag(Index) = 0 Then
                     Dim DuplicateInd As String = ""
                     For j = Index + 1 To LastIndex
                         If UniqueFlag(j) = 0 Then
-                            If strg2(Index) = strg2(j) Then
+                            If SortedGenotype(Index) = SortedGenotype(j) Then
                                 If DuplicateInd.Length > 0 Then
-                                    DuplicateInd = DuplicateInd & "," & .Items(LociIndex(j)).SubItems(0).Text
+                                    DuplicateInd = DuplicateInd & "," & .Items(RowIndex(j)).SubItems(0).Text
                                 Else
-                                    DuplicateInd = .Items(LociIndex(j)).SubItems(0).Text
+                                    DuplicateInd = .Items(RowIndex(j)).SubItems(0).Text
                                 End If
                                 UniqueFlag(j) = 1
                             Else
@@ -472,9 +472,9 @@ Partial Public Class Form3
                         ' closing line.
                         If NumberOfDuplicate <= 5 Then
                             If DuplicateInfo.Length > 0 Then
-                                DuplicateInfo = DuplicateInfo & "," & vbNewLine & "{" & .Items(LociIndex(Index)).SubItems(0).Text & "," & DuplicateInd & "}"
+                                DuplicateInfo = DuplicateInfo & "," & vbNewLine & "{" & .Items(RowIndex(Index)).SubItems(0).Text & "," & DuplicateInd & "}"
                             Else
-                                DuplicateInfo = "{" & .Items(LociIndex(Index)).SubItems(0).Text & "," & DuplicateInd & "}"
+                                DuplicateInfo = "{" & .Items(RowIndex(Index)).SubItems(0).Text & "," & DuplicateInd & "}"
                             End If
                         End If
                     End If
@@ -508,7 +508,7 @@ Partial Public Class Form3
             Array.Sort(IDString, IDIndex)
 
             'To locate offspring individuals that have the given genotypes of given candidates 
-            Dim OffspringForGiveCndID(OffGRows - 1) As Integer
+            Dim OffspringForGivenCndID(OffGRows - 1) As Integer
             Dim GivenCndExist As Boolean
             GivenCndExist = False
 
@@ -523,9 +523,9 @@ Partial Public Class Form3
                     IndexOfOffspringForGivenCnd = Array.IndexOf(IDString, CndID)
                 End If
                 If IndexOfOffspringForGivenCnd < 0 Or IndexOfOffspringForGivenCnd > intRows - 1 Then
-                    OffspringForGiveCndID(Index) = -1
+                    OffspringForGivenCndID(Index) = -1
                 Else
-                    OffspringForGiveCndID(Index) = IndexOfOffspringForGivenCnd
+                    OffspringForGivenCndID(Index) = IndexOfOffspringForGivenCnd
                     GivenCndExist = True
                 End If
             Next
@@ -556,7 +556,7 @@ Partial Public Class Form3
                     End Try
 
                     Dim CndID As String = OffGTypeListView.Items(Index).SubItems(0).Text
-                    Dim IndexOfOffsp As Integer = OffspringForGiveCndID(Index)
+                    Dim IndexOfOffsp As Integer = OffspringForGivenCndID(Index)
                     If IndexOfOffsp >= 0 Then
                         Dim OriginalIndexOffsp As Integer = IDIndex(IndexOfOffsp)
                         If strg.Contains(",") Then strg = strg.Replace(",", " ")

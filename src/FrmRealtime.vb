@@ -9,7 +9,7 @@ Public Class FrmRealtime
 
     Friend FrmRealTimeNumPoint As Integer = 0
 
-    Private Sub frmrealtimedemo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmRealtime_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = Form1
         FrmRealTimeNumPoint = 0
         With ComboBox1
@@ -123,7 +123,7 @@ Public Class FrmRealtime
     ''' Arrays are reference types, so the caller's buffer changes even though it is passed ByVal.
     ''' The oldest value at index 0 is dropped and the new one goes last.
     ''' </summary>
-    Private Sub shiftData(ByVal data As Object, ByVal newValue As Object)
+    Private Sub shiftData(ByVal data() As Double, ByVal newValue As Double)
         For i As Integer = 1 To sampleSize1
             data(i - 1) = data(i)
         Next

@@ -95,7 +95,6 @@ Module MyModule
             .ParametersToolStripMenuItem.Enabled = IO.File.Exists(ProjectPath & "\ProjectInformation.txt")
             .MaleGenotypeToolStripMenuItem.Enabled = DiskDataExistQ
             .FemaleGenotypeToolStripMenuItem.Enabled = DiskDataExistQ
-            .AlleleFrequencyToolStripMenuItem.Enabled = DiskDataExistQ
             .KnownPaternalSibToolStripMenuItem.Enabled = DiskDataExistQ
             .KnownMaternalSibToolStripMenuItem.Enabled = DiskDataExistQ
             .ExcPaternityToolStripMenuItem.Enabled = DiskDataExistQ
@@ -268,23 +267,23 @@ Module MyModule
         ' With the default NumShowLoci of 25, this allows 51 fields: an ID plus two alleles per
         ' locus.
         Dim MaxLoci As Integer = NumShowLoci * 2
-        Dim CheckBoolean As Boolean = False, ErrorMessage As String = "", State As String = ""
-        Dim IsFemaleQ As Boolean = False, temp2 As String
+        Dim ShowProgressQ As Boolean = False, ErrorMessage As String = "", State As String = ""
+        Dim IsGenotypeQ As Boolean = False, NextLine As String
         ' This is set for the offspring, male and female genotype views. Their files start with a
         ' header line and may use comma or space separators.
-        If (MyListView Is Form3.OffGTypeListView) Or (MyListView Is Form3.MaleGTypeListView Or MyListView Is Form3.FemaleGTypeListView) Then IsFemaleQ = True
+        If (MyListView Is Form3.OffGTypeListView) Or (MyListView Is Form3.MaleGTypeListView Or MyListView Is Form3.FemaleGTypeListView) Then IsGenotypeQ = True
 
 
         ' For these list views, progress is shown on Form3's progress bar and errors are reported
         ' on its status strip.
-        If ((MK = 1) Or IsFemaleQ Or (MyListView Is Form3.AlleleFrequencyListView) Or (MyListView Is Form3.PaternityListView) Or (MyListView Is Form3.MaternityListView) Or (MyListView Is Form3.ExcPaternityListView) Or (MyListView Is Form3.ExcMaternityListView) Or (MyListView Is Form3.ExcPaternalSibshipListView) Or (MyListView Is Form3.ExcMaternalSibshipListView)) Then CheckBoolean = True
+        If ((MK = 1) Or IsGenotypeQ Or (MyListView Is Form3.AlleleFrequencyListView) Or (MyListView Is Form3.PaternityListView) Or (MyListView Is Form3.MaternityListView) Or (MyListView Is Form3.ExcPaternityListView) Or (MyListView Is Form3.ExcMaternityListView) Or (MyListView Is Form3.ExcPaternalSibshipListView) Or (MyListView Is Form3.ExcMaternalSibshipListView)) Then ShowProgressQ = True
 
 
-        Dim ValidColumnCount As Integer = 0, MaxValidColumnCount As Integer
-        MaxValidColumnCount = 0
+        Dim RowsSinceRefresh As Integer = 0, RowsPerRefresh As Integer
+        RowsPerRefresh = 0
         ' The progress bar is refreshed every Maximum \ 100 rows, and at least every row. For
         ' example, Maximum 2500 gives a refresh every 25 rows.
-        If CheckBoolean Then MaxValidColumnCount = Math.Max(1, Form3.ToolStripProgressBar4.Maximum \ 100)
+        If ShowProgressQ Then RowsPerRefresh = Math.Max(1, Form3.ToolStripProgressBar4.Maximum \ 100)
 
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -292,8 +291,8 @@ Module MyModule
             fs = New System.IO.FileStream(ListViewFileName, IO.FileMode.Open, IO.FileAccess.Read)
             Dim sr As System.IO.StreamReader
             sr = New System.IO.StreamReader(fs)
-            If IsFemaleQ Then
-                temp2 = sr.ReadLine ' eliminate the first head line
+            If IsGenotypeQ Then
+                NextLine = sr.ReadLine ' eliminate the first head line
             End If
 
             intRows = 0
@@ -305,26 +304,26 @@ Module MyModule
                 Dim SPT As String = ""
                 ' Other files always use a space as the separator, because backslash, slash, tab
                 ' and comma are turned into spaces below.
-                If Not IsFemaleQ Then SPT = " "
+                If Not IsGenotypeQ Then SPT = " "
                 Dim SPT2 As String = SPT & SPT
                 Dim scount As Integer
 
                 Do Until sr.Peek() = -1
-                    If Not IsFemaleQ Then 'read in string to MyString
+                    If Not IsGenotypeQ Then 'read in string to MyString
                         MyString = "&"
                         ' A line whose trimmed text ends in "&" continues on the next non-empty
                         ' line. The "&" is dropped and a separator is inserted, so "12 13 &"
                         ' followed by "14 15" gives "12 13 14 15" once doubled spaces are
                         ' collapsed. The starting "&" marks that nothing has been read yet.
                         Do Until sr.Peek() = -1 OrElse (MyString.Substring(MyString.Length - 1, 1) <> "&")
-                            temp2 = sr.ReadLine.Trim ' temp string
+                            NextLine = sr.ReadLine.Trim
                             ' This Continue Do applies to the inner loop, so blank lines are
                             ' skipped while the logical line is being assembled.
-                            If temp2.Length < 1 Then Continue Do
+                            If NextLine.Length < 1 Then Continue Do
                             If MyString = "&" Then
-                                MyString = temp2
+                                MyString = NextLine
                             Else
-                                MyString = MyString.Substring(0, MyString.Length - 1) + SPT + temp2
+                                MyString = MyString.Substring(0, MyString.Length - 1) + SPT + NextLine
                             End If
                         Loop
                         ' This is reached when the file ends with only blank lines after the last
@@ -371,7 +370,7 @@ Module MyModule
                     ' so the message appears at most once.
                     If ((MK = 1) And JustRowCol And (subitem = MaxLoci)) Then
                         If (MyString.IndexOf(SPT, startpos) > 0) Then
-                            MsgBox("Too many loci!" + vbCrLf + "Only " + CStr(MaxLoci / (2 - MK).ToString) + " loci will be shown.", MsgBoxStyle.Information, "Information")
+                            MsgBox("Too many loci!" + vbCrLf + "Only " + (MaxLoci / (2 - MK)).ToString + " loci will be shown.", MsgBoxStyle.Information, "Information")
                             Cursor.Current = Cursors.WaitCursor
                         End If
                     End If
@@ -392,16 +391,16 @@ Module MyModule
                             For scount = 1 To subitem
                                 myItems.SubItems.Add(SList(scount))
                             Next
-                            If CheckBoolean Then
-                                ValidColumnCount += 1
-                                If ValidColumnCount = MaxValidColumnCount Then
+                            If ShowProgressQ Then
+                                RowsSinceRefresh += 1
+                                If RowsSinceRefresh = RowsPerRefresh Then
                                     ' Math.Min keeps Value within Maximum when the file has more
                                     ' rows than expected. DoEvents lets the form repaint, and the
                                     ' wait cursor is set again afterwards.
                                     Form3.ToolStripProgressBar4.Value = Math.Min(intRows, Form3.ToolStripProgressBar4.Maximum)
                                     Application.DoEvents()
                                     Cursor.Current = Cursors.WaitCursor
-                                    ValidColumnCount = 0
+                                    RowsSinceRefresh = 0
                                 End If
                             End If
                         Else
@@ -416,7 +415,7 @@ Module MyModule
 
                 sr.Close()
 
-                If CheckBoolean Then
+                If ShowProgressQ Then
                     Form3.ToolStripProgressBar4.Value = Form3.ToolStripProgressBar4.Maximum
                     Application.DoEvents()
                     Cursor.Current = Cursors.WaitCursor
@@ -447,7 +446,7 @@ ShowStatus:
         Cursor.Current = Cursors.Default
         ' Errors are reported only for the list views tracked above. For the others, the only sign
         ' of an error is intRows = 0.
-        If CheckBoolean Then Form3.nullStatusStrip(ErrorMessage)
+        If ShowProgressQ Then Form3.nullStatusStrip(ErrorMessage)
     End Sub
 
     ''' <summary>
