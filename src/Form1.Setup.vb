@@ -3,9 +3,6 @@ Imports ChartDirector
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
-	''' <summary>
-	''' WithEvents lets methods handle this process's events through Handles clauses.
-	''' </summary>
 	Private WithEvents myProcess As New Process
 	Private MyProcessIndicator As Short = 0
 	Public MyProcessRunning As Boolean = False

@@ -8,10 +8,6 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets methods attach with Handles clauses. Assigning a new object to one of these
-    ''' fields moves those handlers to the new object and detaches them from the old one.
-    ''' </summary>
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewProjectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -24,10 +20,6 @@ Partial Public Class Form1
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    ''' <summary>
-    ''' Six recent-project slots are declared. Showing more entries needs more items here and in the
-    ''' designer layout.
-    ''' </summary>
     Friend WithEvents Project1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Project2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Project3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -66,10 +58,6 @@ Partial Public Class Form1
     Friend WithEvents MumGtypeEstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutColonyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' A NotifyIcon that is still visible can linger in the tray after the process exits until it
-    ''' is hidden or disposed.
-    ''' </summary>
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -152,24 +140,9 @@ Partial Public Class Form1
     ''' The text, font and position must survive from one call to the next.
     ''' </summary>
     Private StringToPrint As String
-    ''' <summary>
-    ''' Declared without bounds, so it is Nothing until an array is assigned or ReDim'd. Indexing it
-    ''' before then throws.
-    ''' </summary>
     Private ColumnWidth() As Integer
-    ''' <summary>
-    ''' Being a field, it keeps its last value after a print job ends. A job that does not reset it
-    ''' carries on from where the previous one stopped.
-    ''' </summary>
     Private CurrentLineNumber As Integer
-    ''' <summary>
-    ''' Integer fields start at 0 until assigned, so 0 here can mean never set as well as page zero.
-    ''' </summary>
     Private currPage As Integer, FirstPage As Integer, LastPage As Integer
-    ''' <summary>
-    ''' These hold references to the controls being printed, not copies. Edits made to a control
-    ''' while a job is in progress show up in the later pages.
-    ''' </summary>
     Private MyListView As ListView
     Private MyDataGridView As DataGridView
 

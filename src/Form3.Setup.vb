@@ -4,14 +4,8 @@ Partial Public Class Form3
     'Required by the Windows Form Designer
 
     Dim NumPages As Integer = 12
-    ''' <summary>
-    ''' Relies on NumPages being set above; the bound is an upper index, giving 12 flags, 0 to 11.
-    ''' </summary>
     Dim PageChecked(NumPages - 1) As Boolean
 
-    ''' <summary>
-    ''' Upper bound 1 gives two entries, indices 0 and 1.
-    ''' </summary>
     Private MarkerID(1) As String
     Private MarkerDom(1) As Byte
     Private DropRate(1) As Single

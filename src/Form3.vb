@@ -4,11 +4,6 @@
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' These fields are declared WithEvents, so any Handles clause on them follows the field.
-    ''' Assigning another control moves those handlers to it, and assigning Nothing detaches them.
-    ''' Renaming a field breaks every Handles clause that names it.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
@@ -22,10 +17,6 @@
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Errors set through an ErrorProvider stay on their control until they are set again with an
-    ''' empty message.
-    ''' </summary>
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
@@ -54,20 +45,12 @@
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Parameters As System.Windows.Forms.TabPage
     Friend WithEvents SeedLabel As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The Value of a NumericUpDown is a Decimal held between Minimum and Maximum. Reading it as an
-    ''' Integer needs an explicit conversion, and CInt rounds halves to even.
-    ''' </summary>
     Friend WithEvents RandomNumberSeed As System.Windows.Forms.NumericUpDown
     Friend WithEvents LengthOfRun As System.Windows.Forms.GroupBox
     Friend WithEvents LongRun As System.Windows.Forms.RadioButton
     Friend WithEvents MediumRun As System.Windows.Forms.RadioButton
     Friend WithEvents ShortRun As System.Windows.Forms.RadioButton
     Friend WithEvents RunLength As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Radio buttons switch each other off per parent container, not per declaration. Moving a
-    ''' button into another group box or panel changes which options exclude each other.
-    ''' </summary>
     Friend WithEvents FemaleMatingSystem As System.Windows.Forms.GroupBox
     Friend WithEvents FemaleMonogamy As System.Windows.Forms.RadioButton
     Friend WithEvents FemalePolygamy As System.Windows.Forms.RadioButton
@@ -84,10 +67,6 @@
     Friend WithEvents LoadMarkerTypes As System.Windows.Forms.Button
     Friend WithEvents AlleleFrequencyListView As System.Windows.Forms.ListView
     Friend WithEvents MarkerTypeListView As System.Windows.Forms.ListView
-    ''' <summary>
-    ''' The Text of a TextBox is a string. Empty or non-numeric text makes Integer.Parse or
-    ''' Single.Parse throw, so numeric use needs TryParse or a check first.
-    ''' </summary>
     Friend WithEvents NumberOfMarker As System.Windows.Forms.TextBox
     Friend WithEvents AlleleFrequency As System.Windows.Forms.GroupBox
     Friend WithEvents AlleleFrequencyUnknown As System.Windows.Forms.RadioButton
@@ -119,10 +98,6 @@
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
     Friend WithEvents VeryLongRun As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' Monoecious and Dioecious exclude each other only because they share a parent. The same rule
-    ''' holds for the option pairs in Panel4 through Panel7.
-    ''' </summary>
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Monoecious As System.Windows.Forms.RadioButton
     Friend WithEvents Dioecious As System.Windows.Forms.RadioButton
@@ -134,27 +109,16 @@
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' SelectedIndex is -1 while no item is selected. Indexing the Items collection with it throws.
-    ''' </summary>
     Friend WithEvents ListBoxPrior As System.Windows.Forms.ListBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
     Friend WithEvents RadioButtonClone As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonNoClone As System.Windows.Forms.RadioButton
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A ComboBox with no selection also returns -1 from SelectedIndex. Its Text can differ from
-    ''' the selected item unless DropDownStyle is DropDownList.
-    ''' </summary>
     Friend WithEvents ComboBoxUpdateAlleleFre As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents ComboBoxSibshipScale As System.Windows.Forms.ComboBox
     Friend WithEvents PaternityExcTxt As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Threshold text has the same parsing rule as the other numeric text boxes. A decimal
-    ''' separator that does not match the current culture fails or misparses.
-    ''' </summary>
     Friend WithEvents PaternityExcThreshold As System.Windows.Forms.TextBox
     Friend WithEvents MaternityExcTxt As System.Windows.Forms.Label
     Friend WithEvents MaternityExcThreshold As System.Windows.Forms.TextBox
@@ -171,27 +135,12 @@
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripProgressBar4 As System.Windows.Forms.ToolStripProgressBar
 
-    ''' <summary>
-    ''' This defaults to False, so it reads False until code sets it.
-    ''' </summary>
     Private TextBoxChangeRespond As Boolean
 
     Private SameMarkerID As String
-    ''' <summary>
-    ''' A Byte holds 0 to 255. Storing a larger or negative value through a conversion throws
-    ''' OverflowException.
-    ''' </summary>
     Private SameMarkerType As Byte
-    ''' <summary>
-    ''' A Single keeps about seven significant digits. A rate written back to text may not match the
-    ''' typed value exactly.
-    ''' </summary>
     Private SameDropRate As Single
     Private SameFalseRate As Single
-    ''' <summary>
-    ''' File names default to Nothing, not an empty string. VB's = "" comparison treats both alike,
-    ''' but calling .Length or .Trim on Nothing throws.
-    ''' </summary>
     Private MarkerFileName As String
     Private OffGtypeFileName As String
     Private MaleGtypeFileName As String

@@ -120,8 +120,7 @@ Public Class FrmRealtime
     End Sub
 
     ''' <summary>
-    ''' Arrays are reference types, so the caller's buffer changes even though it is passed ByVal.
-    ''' The oldest value at index 0 is dropped and the new one goes last.
+    ''' Shifts data in place: the oldest value at index 0 is dropped and the new one goes last.
     ''' </summary>
     Private Sub shiftData(ByVal data() As Double, ByVal newValue As Double)
         For i As Integer = 1 To sampleSize1

@@ -7,9 +7,6 @@ Module MyModule
     Public ProjectName As String = ""
     Public ProjectPath As String
 
-    ''' <summary>
-    ''' Holds six entries, indices 0 to 5.
-    ''' </summary>
     Public RecentProjects(5) As String
     Public NumberRecentProjects As Short
 
